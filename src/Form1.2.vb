@@ -61,6 +61,15 @@ Partial Public Class Form1
     Friend WithEvents Label126 As System.Windows.Forms.Label
     Friend WithEvents Label125 As System.Windows.Forms.Label
     Friend WithEvents Label124 As System.Windows.Forms.Label
+
+    ' Control arrays that Form1_Load fills, so that a slot or entry number picks its control.
+    Friend SelectIa_ChkBox() As CheckBox
+    Friend SelectPcCh_CmbBox(), SelectPcMsb_CmbBox(), SelectPcLsb_CmbBox(), SelectPcNum_CmbBox() As ComboBox
+    Friend SelectCcCh_CmbBox(), SelectCcNum_CmbBox(), SelectCcVal_CmbBox(), SelectBpmP_CmbBox() As ComboBox
+    Friend SelectGCcCh_CmbBox(), SelectGCcNum_CmbBox(), SelectGCcVOn_CmbBox(), SelectGCcVOff_CmbBox() As ComboBox
+    Friend SelectUtilMenu_CmbBox() As ComboBox
+    Friend SelectIaTitle_TxtBox(), SelectPcTitle_TxtBox(), SelectCcTitle_TxtBox() As TextBox
+    Friend SelectIa_Label() As Label
 #End Region
 
 End Class

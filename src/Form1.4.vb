@@ -110,6 +110,10 @@ Partial Public Class Form1
 
         MINComboBox.Text = "None"
         MOUTComboBox.Text = "None"
+        ' The Text settings above go through the combos' SelectedIndexChanged, which locks a combo
+        ' set to a device; the user picks the devices, so both stay open until then.
+        MINComboBox.Enabled = True
+        MOUTComboBox.Enabled = True
 
         PictureBox1.Image = My.Resources.editorme
 
@@ -197,7 +201,23 @@ Partial Public Class Form1
 
     'MIDI OUT
     Public Sub SendMidiMessageLong(ByVal hMidi As Integer, ByVal bArr As Byte())
-
+        ' The header and the message stay in unmanaged memory until the device is done with them.
+        Dim hdr As New MIDIHDR
+        Dim size As Integer = Marshal.SizeOf(hdr)
+        Dim pHdr As IntPtr = Marshal.AllocHGlobal(size)
+        hdr.lpData = Marshal.AllocHGlobal(bArr.Length)
+        Marshal.Copy(bArr, 0, hdr.lpData, bArr.Length)
+        hdr.dwBufferLength = bArr.Length
+        hdr.dwBytesRecorded = bArr.Length
+        hdr.dwReserved = New IntPtr(7) {}
+        Marshal.StructureToPtr(hdr, pHdr, False)
+        midiOutPrepareHeader(hMidi, pHdr, size)
+        midiOutLongMsg(hMidi, pHdr, size)
+        Do While midiOutUnprepareHeader(hMidi, pHdr, size) = MIDIERR_STILLPLAYING
+            Threading.Thread.Sleep(1)
+        Loop
+        Marshal.FreeHGlobal(hdr.lpData)
+        Marshal.FreeHGlobal(pHdr)
     End Sub
 
     'NEW CLICKED
@@ -334,6 +354,87 @@ Partial Public Class Form1
 
         SaveAsTool()
 
+    End Sub
+
+    Public Sub SaveAsTool()
+        Dim dlg As New SaveFileDialog()
+        dlg.Filter = "SysEx files (*.syx)|*.syx"
+        If dlg.ShowDialog() = DialogResult.OK Then
+            MakeOutputFile()
+            File.WriteAllBytes(dlg.FileName, OutBuffer)
+            OpenFileName = dlg.FileName
+            SaveToolStripMenuItem.Enabled = True
+        End If
+    End Sub
+
+    'OPEN CLICKED
+    Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
+        Dim dlg As New OpenFileDialog()
+        dlg.Filter = "SysEx files (*.syx)|*.syx"
+        If dlg.ShowDialog() = DialogResult.OK Then OpenTool(dlg.FileName)
+    End Sub
+
+    Public Sub OpenTool(ByVal fileName As String)
+        If Not LoadDump(File.ReadAllBytes(fileName)) Then
+            MessageBox.Show("    This file is not a dump !!!", "ERROR")
+            Exit Sub
+        End If
+        Array.Copy(SysExBuffer, SysExBufferOld, SysExBuffer.Length)
+        SysExType = 0
+        OpenFileName = fileName
+        SaveToolStripMenuItem.Enabled = True
+        InitialDisplay()
+    End Sub
+
+    'THE IMAGE AS ONE DUMP: 512 ROW MESSAGES OF 138 BYTES (HEADER, ROW \ 128, ROW MOD 128, 128 DATA BYTES, F7)
+    Public Sub MakeOutputFile()
+        ReDim OutBuffer(512 * 138 - 1)
+        For row As Integer = 0 To 511
+            For i As Integer = 0 To 6
+                OutBuffer(row * 138 + i) = IxySysExHeader(i)
+            Next
+            OutBuffer(row * 138 + 7) = row \ 128
+            OutBuffer(row * 138 + 8) = row Mod 128
+            For i As Integer = 0 To 127
+                OutBuffer(row * 138 + 9 + i) = SysExBuffer(row, i)
+            Next
+            OutBuffer(row * 138 + 137) = &HF7
+        Next
+    End Sub
+
+    'A WHOLE DUMP FILLS SysExBuffer; ANYTHING ELSE LEAVES IT AS IT WAS
+    Public Function LoadDump(ByVal dump As Byte()) As Boolean
+        If dump.Length <> 512 * 138 Then Return False
+        For row As Integer = 0 To 511
+            For i As Integer = 0 To 6
+                If dump(row * 138 + i) <> IxySysExHeader(i) Then Return False
+            Next
+            If dump(row * 138 + 7) <> row \ 128 Or dump(row * 138 + 8) <> row Mod 128 Or dump(row * 138 + 137) <> &HF7 Then Return False
+        Next
+        For row As Integer = 0 To 511
+            For i As Integer = 0 To 127
+                SysExBuffer(row, i) = dump(row * 138 + 9 + i)
+            Next
+        Next
+        Return True
+    End Function
+
+    'UPDATE FIRMWARE CLICKED
+    Private Sub UpdateFirmwareToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateFirmwareToolStripMenuItem.Click
+        If (MOUTComboBox.SelectedIndex = 0) Then
+            MessageBox.Show("    Select a MIDI OUT device !!!", "ERROR")
+            Exit Sub
+        End If
+        Dim dlg As New OpenFileDialog()
+        dlg.Filter = "Firmware (*.syx)|*.syx"
+        If dlg.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If (MsgBox("The firmware of the device will be replaced. Do you want to continue?", MsgBoxStyle.YesNo, "WARNING") = MsgBoxResult.No) Then Exit Sub
+
+        OutBuffer = File.ReadAllBytes(dlg.FileName)
+        Form4.Show()
+        Form4.TopMost = True
+        TabControl1.Enabled = False
+        MenuStrip1.Enabled = False
     End Sub
 
 End Class

@@ -206,6 +206,96 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Fills every list and name box, the global CC and utility combos from SysExBuffer, then
+    ''' selects and shows the first preset, song and set and their first slots as the list clicks do.
+    ''' </summary>
+    Public Sub InitialDisplay()
+        Dim i As Integer
+
+        List_Preset.Items.Clear()
+        List_AvPreset.Items.Clear()
+        List_Song.Items.Clear()
+        List_AvSong.Items.Clear()
+        List_Set.Items.Clear()
+        For i = 0 To 359
+            List_Preset.Items.Add(" BK" & Format(i \ 4 + 1, "00") & " PRST" & CStr(i Mod 4 + 1) & " : " & RTrim(RowText(i, 112, 12)))
+            List_AvPreset.Items.Add(List_Preset.Items(i))
+        Next
+        List_Preset.Items.Add(" GLOB PRST  : " & RTrim(RowText(360, 112, 12)))
+        For i = 0 To 98
+            List_Song.Items.Add(" SONG " & Format(i + 1, "00") & " : " & RTrim(RowText(i + 361, 48, 12)))
+            List_AvSong.Items.Add(List_Song.Items(i))
+        Next
+        For i = 0 To 39
+            List_Set.Items.Add(" SET " & Format(i + 1, "00") & " : " & RTrim(RowText(i + 460, 48, 12)))
+        Next
+
+        ' Names: L1-C3 in row 501, PC1-PC4 and CC1-CC4 in row 500, 8 characters each.
+        For i = 0 To 9
+            SelectIaTitle_TxtBox(i).Text = RTrim(RowText(501, i * 8, 8))
+            SelectIa_Label(i).Text = SelectIaTitle_TxtBox(i).Text
+        Next
+        For i = 0 To 3
+            SelectPcTitle_TxtBox(i).Text = RTrim(RowText(500, i * 8, 8))
+            SelectCcTitle_TxtBox(i).Text = RTrim(RowText(500, i * 8 + 64, 8))
+        Next
+
+        Display_GlobalCc()
+        Display_Utility()
+
+        List_Preset.Enabled = True
+        List_Song.Enabled = True
+        List_AvPreset.Enabled = True
+        List_PresetInSong.Enabled = True
+        List_Set.Enabled = True
+        List_SongInSet.Enabled = True
+        List_AvSong.Enabled = True
+
+        List_Preset.SelectedIndex = 0
+        List_Preset_MouseClick(List_Preset, Nothing)
+        List_Song.SelectedIndex = 0
+        List_Song_MouseClick(List_Song, Nothing)
+        List_PresetInSong.SelectedIndex = 0
+        List_PresetInSong_MouseClick(List_PresetInSong, Nothing)
+        List_Set.SelectedIndex = 0
+        List_Set_MouseClick(List_Set, Nothing)
+        List_SongInSet.SelectedIndex = 0
+        List_SongInSet_MouseClick(List_SongInSet, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' The 4 preset slots of the selected song: bank (byte 0) and preset (byte 1) of each 8-byte
+    ''' slot give the preset index bank * 128 + preset.
+    ''' </summary>
+    Sub Display_PresetInSong()
+        For i As Integer = 0 To 3
+            PresetInSong(i) = SysExBuffer(List_Song.SelectedIndex + 361, i * 8) * 128 + SysExBuffer(List_Song.SelectedIndex + 361, i * 8 + 1)
+            List_PresetInSong.Items.Add(" PRST" & CStr(i + 1) & " : " & RowText(PresetInSong(i), 112, 12))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The 40 song slots of the selected set, one song index per byte.
+    ''' </summary>
+    Sub Display_SongInSet()
+        For i As Integer = 0 To 39
+            SongInSet(i) = SysExBuffer(List_Set.SelectedIndex + 460, i)
+            List_SongInSet.Items.Add(" SONG " & Format(i + 1, "00") & " : " & RowText(SongInSet(i) + 361, 48, 12))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The text of a name in the image; a byte outside 32 to 125 reads as a space.
+    ''' </summary>
+    Private Function RowText(ByVal row As Integer, ByVal start As Integer, ByVal length As Integer) As String
+        Dim text As String = ""
+        For i As Integer = start To start + length - 1
+            If SysExBuffer(row, i) > &H1F And SysExBuffer(row, i) < &H7E Then text &= Chr(SysExBuffer(row, i)) Else text &= " "
+        Next
+        Return text
+    End Function
+
+    ''' <summary>
     ''' Handlers pass (slot, field): field 0 is channel, 1 number, 2 MSB and 3 LSB, matching the
     ''' PresetPc columns.
     ''' </summary>

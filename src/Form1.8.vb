@@ -3,9 +3,11 @@ Imports System.IO.Ports
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ' The first 7 bytes of every row message of a dump.
+    Dim IxySysExHeader() As Integer = {&HF0, &H0, &H21, &H6, &H0, &H7, &H7F}
+
     '************** Initial Setting ************************* 
     Public Sub InitialLoad()
-        Dim IxySysExHeader() As Integer = {&HF0, &H0, &H21, &H6, &H0, &H7, &H7F}
         ' Template for bytes 0-31 of rows 0-360; every value is below &H80, as SysEx data bytes
         ' must be.
         Dim IxySysExParmChange() As Integer = {&H0, &H0, &H0, &H0, &H0, &H1, &H0, &H78, &H0, &H1, &H2, &H3, &H4, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0}

@@ -41,7 +41,7 @@ Partial Class Form4
         '
         'Button1
         '
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.Button1.BackColor = System.Drawing.Color.Silver
         Me.Button1.Location = New System.Drawing.Point(289, 90)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(51, 22)

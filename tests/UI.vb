@@ -53,10 +53,14 @@ Friend Module UI
             If Not dialog.Modal Then Continue For
             Dim reply As String()
             SyncLock Answers
-                If Answers.Count = 0 Then Exit Sub
-                reply = Answers.Dequeue()
+                reply = If(Answers.Count = 0, Nothing, Answers.Dequeue())
             End SyncLock
-            Seen.Add(dialog.Text)
+            ' A dialog that no test expects is closed, so that the test fails instead of waiting.
+            Seen.Add(If(reply Is Nothing, "unexpected ", "") & dialog.Text)
+            If reply Is Nothing Then
+                dialog.Close()
+                Continue For
+            End If
             For Each c As Control In dialog.Controls
                 If reply(1) IsNot Nothing AndAlso TypeOf c Is ComboBox Then c.Text = reply(1)
             Next

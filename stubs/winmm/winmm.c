@@ -179,7 +179,7 @@ static void receive(const unsigned char *data, uint32_t length)
         return;
     pthread_mutex_lock(&lock);
     load_image();
-    if (length == ROW_MESSAGE && data[ROW_MESSAGE - 1] == 0xF7 && data[7] < 4) {
+    if (length == ROW_MESSAGE && data[ROW_MESSAGE - 1] == 0xF7 && data[7] < 4 && data[8] < 128) {
         memcpy(image[data[7] * 128 + data[8]], data + 9, 128);
         have_image = 1;
         save_image();
@@ -190,6 +190,29 @@ static void receive(const unsigned char *data, uint32_t length)
         pthread_create(&sender, NULL, send_dump, NULL);
     }
 }
+
+static uint32_t prepare(int open_handle, MIDIHDR *hdr)
+{
+    if (!open_handle)
+        return MMSYSERR_INVALHANDLE;
+    hdr->dwFlags = MHDR_PREPARED;
+    return MMSYSERR_NOERROR;
+}
+
+static uint32_t unprepare(int handle, MIDIHDR *hdr)
+{
+    if (!handle)
+        return MMSYSERR_INVALHANDLE;
+    if (hdr->dwFlags & MHDR_INQUEUE)
+        return MIDIERR_STILLPLAYING;
+    hdr->dwFlags &= ~MHDR_PREPARED;
+    return MMSYSERR_NOERROR;
+}
+
+uint32_t midiInPrepareHeader(int32_t h, MIDIHDR *hdr, uint32_t size) { (void)size; return prepare(h == IN_HANDLE && in_open, hdr); }
+uint32_t midiInUnprepareHeader(int32_t h, MIDIHDR *hdr, uint32_t size) { (void)size; return unprepare(h == IN_HANDLE, hdr); }
+uint32_t midiOutPrepareHeader(int32_t h, MIDIHDR *hdr, uint32_t size) { (void)size; return prepare(h == OUT_HANDLE && out_open, hdr); }
+uint32_t midiOutUnprepareHeader(int32_t h, MIDIHDR *hdr, uint32_t size) { (void)size; return unprepare(h == OUT_HANDLE, hdr); }
 
 uint32_t midiInGetNumDevs(void) { return 1; }
 uint32_t midiOutGetNumDevs(void) { return 1; }
@@ -226,26 +249,6 @@ uint32_t midiInOpen(int32_t *handle, uint32_t id, MIDIINPROC callback, intptr_t 
     in_callback = callback;
     in_instance = instance;
     *handle = IN_HANDLE;
-    return MMSYSERR_NOERROR;
-}
-
-uint32_t midiInPrepareHeader(int32_t h, MIDIHDR *hdr, uint32_t size)
-{
-    (void)size;
-    if (h != IN_HANDLE || !in_open)
-        return MMSYSERR_INVALHANDLE;
-    hdr->dwFlags = MHDR_PREPARED;
-    return MMSYSERR_NOERROR;
-}
-
-uint32_t midiInUnprepareHeader(int32_t h, MIDIHDR *hdr, uint32_t size)
-{
-    (void)size;
-    if (h != IN_HANDLE)
-        return MMSYSERR_INVALHANDLE;
-    if (hdr->dwFlags & MHDR_INQUEUE)
-        return MIDIERR_STILLPLAYING;
-    hdr->dwFlags &= ~MHDR_PREPARED;
     return MMSYSERR_NOERROR;
 }
 
@@ -305,26 +308,6 @@ uint32_t midiOutOpen(int32_t *handle, uint32_t id, intptr_t callback, intptr_t i
         return MMSYSERR_BADDEVICEID;
     out_open = 1;
     *handle = OUT_HANDLE;
-    return MMSYSERR_NOERROR;
-}
-
-uint32_t midiOutPrepareHeader(int32_t h, MIDIHDR *hdr, uint32_t size)
-{
-    (void)size;
-    if (h != OUT_HANDLE || !out_open)
-        return MMSYSERR_INVALHANDLE;
-    hdr->dwFlags = MHDR_PREPARED;
-    return MMSYSERR_NOERROR;
-}
-
-uint32_t midiOutUnprepareHeader(int32_t h, MIDIHDR *hdr, uint32_t size)
-{
-    (void)size;
-    if (h != OUT_HANDLE)
-        return MMSYSERR_INVALHANDLE;
-    if (hdr->dwFlags & MHDR_INQUEUE)
-        return MIDIERR_STILLPLAYING;
-    hdr->dwFlags &= ~MHDR_PREPARED;
     return MMSYSERR_NOERROR;
 }
 

@@ -202,22 +202,14 @@ Partial Public Class Form1
     'MIDI OUT
     Public Sub SendMidiMessageLong(ByVal hMidi As Integer, ByVal bArr As Byte())
         ' The header and the message stay in unmanaged memory until the device is done with them.
-        Dim hdr As New MIDIHDR
-        Dim size As Integer = Marshal.SizeOf(hdr)
-        Dim pHdr As IntPtr = Marshal.AllocHGlobal(size)
-        hdr.lpData = Marshal.AllocHGlobal(bArr.Length)
-        Marshal.Copy(bArr, 0, hdr.lpData, bArr.Length)
-        hdr.dwBufferLength = bArr.Length
-        hdr.dwBytesRecorded = bArr.Length
-        hdr.dwReserved = New IntPtr(7) {}
-        Marshal.StructureToPtr(hdr, pHdr, False)
-        midiOutPrepareHeader(hMidi, pHdr, size)
-        midiOutLongMsg(hMidi, pHdr, size)
-        Do While midiOutUnprepareHeader(hMidi, pHdr, size) = MIDIERR_STILLPLAYING
+        Dim pHdr As IntPtr = NewMidiHdr(bArr.Length)
+        Marshal.Copy(bArr, 0, Marshal.ReadIntPtr(pHdr), bArr.Length)
+        midiOutPrepareHeader(hMidi, pHdr, MIDIHDR_SIZE)
+        midiOutLongMsg(hMidi, pHdr, MIDIHDR_SIZE)
+        Do While midiOutUnprepareHeader(hMidi, pHdr, MIDIHDR_SIZE) = MIDIERR_STILLPLAYING
             Threading.Thread.Sleep(1)
         Loop
-        Marshal.FreeHGlobal(hdr.lpData)
-        Marshal.FreeHGlobal(pHdr)
+        FreeMidiHdr(pHdr)
     End Sub
 
     'NEW CLICKED

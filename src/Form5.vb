@@ -13,7 +13,6 @@ Public Class Form5
     Private Stopping As Boolean
 
     Private Sub Form5_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
-        Dim hdr As New MIDIHDR
         ProgressBar1.Maximum = 512
         If midiInOpen(hMidiIn, Array.IndexOf(GB_MIDI_Input, NameInputDevice), InProc, IntPtr.Zero, CALLBACK_FUNCTION) <> 0 Then
             Label1.Text = "Cannot open " & NameInputDevice
@@ -21,13 +20,9 @@ Public Class Form5
         End If
         ' Four buffers of 256 bytes, each large enough for one row message.
         For i As Integer = 0 To 3
-            Dim pHdr As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(hdr))
-            hdr.lpData = Marshal.AllocHGlobal(256)
-            hdr.dwBufferLength = 256
-            hdr.dwReserved = New IntPtr(7) {}
-            Marshal.StructureToPtr(hdr, pHdr, False)
-            midiInPrepareHeader(hMidiIn, pHdr, Marshal.SizeOf(hdr))
-            midiInAddBuffer(hMidiIn, pHdr, Marshal.SizeOf(hdr))
+            Dim pHdr As IntPtr = NewMidiHdr(256)
+            midiInPrepareHeader(hMidiIn, pHdr, MIDIHDR_SIZE)
+            midiInAddBuffer(hMidiIn, pHdr, MIDIHDR_SIZE)
             InHeaders.Add(pHdr)
         Next
         midiInStart(hMidiIn)
@@ -52,7 +47,7 @@ Public Class Form5
                 Received.AddRange(msg)
                 RowCount += 1
             End If
-            If Not Stopping Then midiInAddBuffer(hMidi, dwParam1, Marshal.SizeOf(hdr))
+            If Not Stopping Then midiInAddBuffer(hMidi, dwParam1, MIDIHDR_SIZE)
         End SyncLock
     End Sub
 
@@ -79,9 +74,8 @@ Public Class Form5
         If hMidiIn <> 0 Then
             midiInReset(hMidiIn)
             For Each pHdr As IntPtr In InHeaders
-                midiInUnprepareHeader(hMidiIn, pHdr, Marshal.SizeOf(GetType(MIDIHDR)))
-                Marshal.FreeHGlobal(Marshal.ReadIntPtr(pHdr))
-                Marshal.FreeHGlobal(pHdr)
+                midiInUnprepareHeader(hMidiIn, pHdr, MIDIHDR_SIZE)
+                FreeMidiHdr(pHdr)
             Next
             InHeaders.Clear()
             midiInClose(hMidiIn)

@@ -51,6 +51,24 @@ Module mdlmidi
         <MarshalAs(UnmanagedType.ByValArray, SizeConst:=8)> Public dwReserved() As IntPtr
     End Structure
 
+    Public ReadOnly MIDIHDR_SIZE As Integer = Marshal.SizeOf(GetType(MIDIHDR))
+
+    ' A MIDIHDR and its data buffer of the given length, both in unmanaged memory.
+    Public Function NewMidiHdr(ByVal length As Integer) As IntPtr
+        Dim hdr As New MIDIHDR
+        Dim pHdr As IntPtr = Marshal.AllocHGlobal(MIDIHDR_SIZE)
+        hdr.lpData = Marshal.AllocHGlobal(length)
+        hdr.dwBufferLength = length
+        hdr.dwReserved = New IntPtr(7) {}
+        Marshal.StructureToPtr(hdr, pHdr, False)
+        Return pHdr
+    End Function
+
+    Public Sub FreeMidiHdr(ByVal pHdr As IntPtr)
+        Marshal.FreeHGlobal(Marshal.ReadIntPtr(pHdr))
+        Marshal.FreeHGlobal(pHdr)
+    End Sub
+
     Public Delegate Sub MidiInProc(ByVal hMidiIn As Integer, ByVal wMsg As Integer, ByVal dwInstance As IntPtr, ByVal dwParam1 As IntPtr, ByVal dwParam2 As IntPtr)
 
     Public Declare Function midiInGetNumDevs Lib "winmm.dll" () As Integer

@@ -255,33 +255,34 @@ Partial Public Class Form1
         List_Preset_MouseClick(List_Preset, Nothing)
         List_Song.SelectedIndex = 0
         List_Song_MouseClick(List_Song, Nothing)
-        List_PresetInSong.SelectedIndex = 0
-        List_PresetInSong_MouseClick(List_PresetInSong, Nothing)
         List_Set.SelectedIndex = 0
         List_Set_MouseClick(List_Set, Nothing)
-        List_SongInSet.SelectedIndex = 0
-        List_SongInSet_MouseClick(List_SongInSet, Nothing)
     End Sub
 
     ''' <summary>
     ''' The 4 preset slots of the selected song: bank (byte 0) and preset (byte 1) of each 8-byte
-    ''' slot give the preset index bank * 128 + preset.
+    ''' slot give the preset index bank * 128 + preset. The first slot is then selected and shown.
     ''' </summary>
     Sub Display_PresetInSong()
         For i As Integer = 0 To 3
             PresetInSong(i) = SysExBuffer(List_Song.SelectedIndex + 361, i * 8) * 128 + SysExBuffer(List_Song.SelectedIndex + 361, i * 8 + 1)
             List_PresetInSong.Items.Add(" PRST" & CStr(i + 1) & " : " & RowText(PresetInSong(i), 112, 12))
         Next
+        List_PresetInSong.SelectedIndex = 0
+        List_PresetInSong_MouseClick(List_PresetInSong, Nothing)
     End Sub
 
     ''' <summary>
-    ''' The 40 song slots of the selected set, one song index per byte.
+    ''' The 40 song slots of the selected set, one song index per byte. The first slot is then
+    ''' selected and shown.
     ''' </summary>
     Sub Display_SongInSet()
         For i As Integer = 0 To 39
             SongInSet(i) = SysExBuffer(List_Set.SelectedIndex + 460, i)
             List_SongInSet.Items.Add(" SONG " & Format(i + 1, "00") & " : " & RowText(SongInSet(i) + 361, 48, 12))
         Next
+        List_SongInSet.SelectedIndex = 0
+        List_SongInSet_MouseClick(List_SongInSet, Nothing)
     End Sub
 
     ''' <summary>

@@ -114,24 +114,24 @@ Public Class EditorTests
     Public Sub SongSlotsTakeAvailablePresetsWithTheirTempoAndCopyCopiesTheSong()
         Run(Sub()
                 Main.TabControl1.SelectedTab = Main.TabPage3
+                ' A song click selects and shows its first slot, which then takes the edits.
                 ClickItem(Main.List_Song, 2)
-                ClickItem(Main.List_PresetInSong, 1)
                 ClickItem(Main.List_AvPreset, 300, "OnMouseDoubleClick")
                 Main.BpmSBpm_CmbBox.SelectedIndex = 100
                 Type(Main.TxtSongTitle, "OPENER")
-                Assert.Equal({2, 44, 1, 12}, {SysExBuffer(363, 8), SysExBuffer(363, 9), SysExBuffer(363, 10), SysExBuffer(363, 11)})
+                Assert.Equal({2, 44, 1, 12}, {SysExBuffer(363, 0), SysExBuffer(363, 1), SysExBuffer(363, 2), SysExBuffer(363, 3)})
                 Assert.Equal("OPENER      ", Bytes(363, 48, 12))
                 Assert.Equal(" SONG 03 : OPENER", Main.List_Song.Items(2))
                 Assert.Equal(" SONG 03 : OPENER", Main.List_AvSong.Items(2))
 
                 ClickItem(Main.List_Song, 0)
-                ClickItem(Main.List_PresetInSong, 1)
                 Assert.Equal({0, 120}, {Main.List_AvPreset.SelectedIndex, SongBpm})
                 ClickItem(Main.List_Song, 2)
                 Assert.Equal("OPENER", Main.TxtSongTitle.Text)
-                Assert.Equal(" PRST2 :   BK76 PRST1", Main.List_PresetInSong.Items(1))
-                ClickItem(Main.List_PresetInSong, 1)
+                Assert.Equal(" PRST1 :   BK76 PRST1", Main.List_PresetInSong.Items(0))
                 Assert.Equal({"300", "140"}, {CStr(Main.List_AvPreset.SelectedIndex), Main.BpmSBpm_CmbBox.Text})
+                ClickItem(Main.List_PresetInSong, 1)
+                Assert.Equal({PresetInSong(1), 120}, {Main.List_AvPreset.SelectedIndex, SongBpm})
             End Sub)
 
         Answer("Yes")
@@ -147,22 +147,22 @@ Public Class EditorTests
     Public Sub SetSlotsTakeAvailableSongsAndCopyCopiesTheSet()
         Run(Sub()
                 Main.TabControl1.SelectedTab = Main.TabPage7
+                ' A set click selects and shows its first slot, which then takes the song.
                 ClickItem(Main.List_Set, 1)
-                ClickItem(Main.List_SongInSet, 3)
-                Assert.Equal(3, Main.List_AvSong.SelectedIndex)
                 ClickItem(Main.List_AvSong, 20, "OnMouseDoubleClick")
                 Type(Main.TxtSetTitle, "GIG")
-                Assert.Equal(20, SysExBuffer(461, 3))
+                Assert.Equal(20, SysExBuffer(461, 0))
                 Assert.Equal("GIG         ", Bytes(461, 48, 12))
                 Assert.Equal(" SET 02 : GIG", Main.List_Set.Items(1))
 
                 ClickItem(Main.List_Set, 0)
-                Assert.Equal(" SONG 04 :       SONG04", Main.List_SongInSet.Items(3))
+                Assert.Equal(" SONG 01 :       SONG01", Main.List_SongInSet.Items(0))
                 ClickItem(Main.List_Set, 1)
                 Assert.Equal("GIG", Main.TxtSetTitle.Text)
-                Assert.Equal(" SONG 04 :       SONG21", Main.List_SongInSet.Items(3))
-                ClickItem(Main.List_SongInSet, 3)
+                Assert.Equal(" SONG 01 :       SONG21", Main.List_SongInSet.Items(0))
                 Assert.Equal(20, Main.List_AvSong.SelectedIndex)
+                ClickItem(Main.List_SongInSet, 3)
+                Assert.Equal(3, Main.List_AvSong.SelectedIndex)
             End Sub)
 
         Answer("Yes")

@@ -304,7 +304,7 @@ Partial Public Class Form1
 
             For i As Integer = 0 To 3
                 If PresetInSong(i) = PresetCopy Then
-                    If PresetCopy < 9 Then
+                    If PresetCopy < 360 Then
                         List_PresetInSong.Items(i) = " PRST" & CStr(i + 1) & " : " & TxtPresetTitle.Text
                     End If
                 End If
@@ -456,7 +456,7 @@ Partial Public Class Form1
 
         For y As Integer = 0 To 3
             If PresetInSong(y) = List_Preset.SelectedIndex Then
-                If List_Preset.SelectedIndex < 9 Then
+                If List_Preset.SelectedIndex < 360 Then
 
                     List_PresetInSong.Items(y) = " PRST" & CStr(y + 1) & " : " & TxtPresetTitle.Text
                 End If
@@ -703,6 +703,12 @@ Partial Public Class Form1
                 ' Set records are 128 bytes at row 460 plus the set index.
                 SysExBuffer(SetCopy + 460, i) = SysExBuffer(targetIdx + 460, i)
             Next
+
+            If SetCopy < 9 Then
+                List_Set.Items(SetCopy) = " SET 0" & CStr(SetCopy + 1) & " : " & TxtSetTitle.Text
+            Else
+                List_Set.Items(SetCopy) = " SET " & CStr(SetCopy + 1) & " : " & TxtSetTitle.Text
+            End If
         End If
     End Sub
 #End Region

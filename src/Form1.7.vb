@@ -12,6 +12,8 @@ Partial Public Class Form1
         Dim AsciTxt_Receive As Integer = 0
         Dim P_Asci_Text As String = ""
         Dim P_Send_Text As String = ""
+        ' With no song, slot or preset selected there is nothing to fill.
+        If SelectedSong < 0 Or SelectedPresetInSong < 0 Or SelectedAvPreset < 0 Then Exit Sub
         ' Splits the flat preset index into two 7-bit parts for the memory image. For example,
         ' index 300 gives Bnk 2 and Prst 44.
         Dim Bnk As Integer = SelectedAvPreset \ 128
@@ -181,6 +183,8 @@ Partial Public Class Form1
         Dim AsciTxt_Receive As Integer = 0
         Dim S_Asci_Text As String = ""
         Dim S_Send_Text As String = ""
+        ' With no set, slot or song selected there is nothing to fill.
+        If SelectedSet < 0 Or SelectedSongInSet < 0 Or SelectedAvSong < 0 Then Exit Sub
 
         ' Set rows start at row 460. Each slot is one byte holding the song index.
         SysExBuffer(SelectedSet + 460, SelectedSongInSet) = SelectedAvSong

@@ -132,6 +132,11 @@ Public Class EditorTests
                 Assert.Equal({"300", "140"}, {CStr(Main.List_AvPreset.SelectedIndex), Main.BpmSBpm_CmbBox.Text})
                 ClickItem(Main.List_PresetInSong, 1)
                 Assert.Equal({PresetInSong(1), 120}, {Main.List_AvPreset.SelectedIndex, SongBpm})
+                ' With no slot selected, a double-clicked preset goes nowhere.
+                Dim song As String = Bytes(363, 0, 128)
+                Main.List_PresetInSong.SelectedIndex = -1
+                ClickItem(Main.List_AvPreset, 7, "OnMouseDoubleClick")
+                Assert.Equal(song, Bytes(363, 0, 128))
             End Sub)
 
         Answer("Yes")
@@ -163,6 +168,10 @@ Public Class EditorTests
                 Assert.Equal(20, Main.List_AvSong.SelectedIndex)
                 ClickItem(Main.List_SongInSet, 3)
                 Assert.Equal(3, Main.List_AvSong.SelectedIndex)
+                Dim setRow As String = Bytes(461, 0, 128)
+                Main.List_SongInSet.SelectedIndex = -1
+                ClickItem(Main.List_AvSong, 7, "OnMouseDoubleClick")
+                Assert.Equal(setRow, Bytes(461, 0, 128))
             End Sub)
 
         Answer("Yes")

@@ -354,70 +354,66 @@ Partial Public Class Form1
     ''' Takes the changed field from its combo box and the other three from PresetPc, then writes
     ''' the whole slot back to the selected preset's row.
     ''' </summary>
-    Sub PcChanged(ByVal ire0 As Integer, ByVal ire1 As Integer)
+    Sub PcChanged(ByVal slot As Integer, ByVal field As Integer)
         Dim iPcCh, iPcNum, iPcMsb, iPcLsb As Integer
 
-        If ire1 = 0 Then
-            iPcCh = SelectPcCh_CmbBox(ire0).SelectedIndex
-            iPcNum = PresetPc(ire0, 1)
-            iPcMsb = PresetPc(ire0, 2)
-            iPcLsb = PresetPc(ire0, 3)
-        ElseIf ire1 = 1 Then
-            iPcCh = PresetPc(ire0, 0)
-            iPcNum = SelectPcNum_CmbBox(ire0).SelectedIndex
-            iPcMsb = PresetPc(ire0, 2)
-            iPcLsb = PresetPc(ire0, 3)
-        ElseIf ire1 = 2 Then
-            iPcCh = PresetPc(ire0, 0)
-            iPcNum = PresetPc(ire0, 1)
-            iPcMsb = SelectPcMsb_CmbBox(ire0).SelectedIndex
-            iPcLsb = PresetPc(ire0, 3)
+        If field = 0 Then
+            iPcCh = SelectPcCh_CmbBox(slot).SelectedIndex
+            iPcNum = PresetPc(slot, 1)
+            iPcMsb = PresetPc(slot, 2)
+            iPcLsb = PresetPc(slot, 3)
+        ElseIf field = 1 Then
+            iPcCh = PresetPc(slot, 0)
+            iPcNum = SelectPcNum_CmbBox(slot).SelectedIndex
+            iPcMsb = PresetPc(slot, 2)
+            iPcLsb = PresetPc(slot, 3)
+        ElseIf field = 2 Then
+            iPcCh = PresetPc(slot, 0)
+            iPcNum = PresetPc(slot, 1)
+            iPcMsb = SelectPcMsb_CmbBox(slot).SelectedIndex
+            iPcLsb = PresetPc(slot, 3)
         Else
-            iPcCh = PresetPc(ire0, 0)
-            iPcNum = PresetPc(ire0, 1)
-            iPcMsb = PresetPc(ire0, 2)
-            iPcLsb = SelectPcLsb_CmbBox(ire0).SelectedIndex
+            iPcCh = PresetPc(slot, 0)
+            iPcNum = PresetPc(slot, 1)
+            iPcMsb = PresetPc(slot, 2)
+            iPcLsb = SelectPcLsb_CmbBox(slot).SelectedIndex
         End If
 
         'Update
-        PresetPc(ire0, 0) = iPcCh
-        PresetPc(ire0, 1) = iPcNum
-        PresetPc(ire0, 2) = iPcMsb
-        PresetPc(ire0, 3) = iPcLsb
+        PresetPc(slot, 0) = iPcCh
+        PresetPc(slot, 1) = iPcNum
+        PresetPc(slot, 2) = iPcMsb
+        PresetPc(slot, 3) = iPcLsb
 
         'Update Array
-        Dim i As Integer = iPcCh
-        Dim j As Integer = iPcNum
-        Dim k As Integer = iPcMsb
-        Dim l As Integer = iPcLsb
-        Dim pcaddr As Integer = (ire0 * 8) + 32
-        SysExBuffer(List_Preset.SelectedIndex, pcaddr) = CByte(i)
+        Dim pcaddr As Integer = (slot * 8) + 32
+        SysExBuffer(List_Preset.SelectedIndex, pcaddr) = CByte(iPcCh)
         ' Number, MSB or LSB index 128 does not fit in a 7-bit SysEx data byte. It is stored as 0
         ' with a flag bit in the slot's byte +7: bit 0 for number, bit 1 for MSB, bit 2 for LSB.
-        If j >= 128 Then
-            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 1) = CByte(0)
+        If iPcNum >= 128 Then
+            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 1) = 0
             BitSet(SysExBuffer(List_Preset.SelectedIndex, pcaddr + 7), 0)
 
         Else
-            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 1) = CByte(j)
+            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 1) = CByte(iPcNum)
             BitClear(SysExBuffer(List_Preset.SelectedIndex, pcaddr + 7), 0)
         End If
         ' BitResult is stored before the next bit call, so that call starts from the flag byte
         ' with this bit already changed. This lets the three bits build up in the one byte.
         SysExBuffer(List_Preset.SelectedIndex, pcaddr + 7) = CByte(BitResult)
-        If k >= 128 Then
-            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 2) = CByte(0)
+        If iPcMsb >= 128 Then
+            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 2) = 0
             BitSet(SysExBuffer(List_Preset.SelectedIndex, pcaddr + 7), 1)
         Else
-            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 2) = CByte(k)
+            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 2) = CByte(iPcMsb)
             BitClear(SysExBuffer(List_Preset.SelectedIndex, pcaddr + 7), 1)
         End If
         SysExBuffer(List_Preset.SelectedIndex, pcaddr + 7) = CByte(BitResult)
-        If l >= 128 Then
-            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 3) = CByte(0)
+        If iPcLsb >= 128 Then
+            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 3) = 0
             BitSet(SysExBuffer(List_Preset.SelectedIndex, pcaddr + 7), 2)
         Else
-            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 3) = CByte(l)
+            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 3) = CByte(iPcLsb)
             BitClear(SysExBuffer(List_Preset.SelectedIndex, pcaddr + 7), 2)
         End If
         SysExBuffer(List_Preset.SelectedIndex, pcaddr + 7) = CByte(BitResult)
@@ -465,47 +461,44 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Works like PcChanged for CC slots. A number of 128 uses bit 3 of the byte at pcaddr + 3,
+    ''' Works like PcChanged for CC slots. A number of 128 uses bit 3 of the byte at ccAddr + 3,
     ''' which is also the PC slot's flag byte, so bits 0–2 there must be kept.
     ''' </summary>
-    Sub CcChanged(ByVal ire0 As Integer, ByVal ire1 As Integer)
+    Sub CcChanged(ByVal slot As Integer, ByVal field As Integer)
         Dim iCcCh, iCcNum, iCcVal As Integer
 
-        If ire1 = 0 Then
-            iCcCh = SelectCcCh_CmbBox(ire0).SelectedIndex
-            iCcNum = PresetCc(ire0, 1)
-            iCcVal = PresetCc(ire0, 2)
-        ElseIf ire1 = 1 Then
-            iCcCh = PresetCc(ire0, 0)
-            iCcNum = SelectCcNum_CmbBox(ire0).SelectedIndex
-            iCcVal = PresetCc(ire0, 2)
+        If field = 0 Then
+            iCcCh = SelectCcCh_CmbBox(slot).SelectedIndex
+            iCcNum = PresetCc(slot, 1)
+            iCcVal = PresetCc(slot, 2)
+        ElseIf field = 1 Then
+            iCcCh = PresetCc(slot, 0)
+            iCcNum = SelectCcNum_CmbBox(slot).SelectedIndex
+            iCcVal = PresetCc(slot, 2)
         Else
-            iCcCh = PresetCc(ire0, 0)
-            iCcNum = PresetCc(ire0, 1)
-            iCcVal = SelectCcVal_CmbBox(ire0).SelectedIndex
+            iCcCh = PresetCc(slot, 0)
+            iCcNum = PresetCc(slot, 1)
+            iCcVal = SelectCcVal_CmbBox(slot).SelectedIndex
         End If
 
         'Update
-        PresetCc(ire0, 0) = iCcCh
-        PresetCc(ire0, 1) = iCcNum
-        PresetCc(ire0, 2) = iCcVal
+        PresetCc(slot, 0) = iCcCh
+        PresetCc(slot, 1) = iCcNum
+        PresetCc(slot, 2) = iCcVal
 
         'Update Array
-        Dim i As Integer = iCcCh
-        Dim j As Integer = iCcNum
-        Dim k As Integer = iCcVal
-        Dim pcaddr As Integer = (ire0 * 8) + 36
-        SysExBuffer(List_Preset.SelectedIndex, pcaddr) = CByte(i)
-        If j >= 128 Then
-            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 1) = CByte(0)
-            BitSet(SysExBuffer(List_Preset.SelectedIndex, pcaddr + 3), 3)
+        Dim ccAddr As Integer = (slot * 8) + 36
+        SysExBuffer(List_Preset.SelectedIndex, ccAddr) = CByte(iCcCh)
+        If iCcNum >= 128 Then
+            SysExBuffer(List_Preset.SelectedIndex, ccAddr + 1) = 0
+            BitSet(SysExBuffer(List_Preset.SelectedIndex, ccAddr + 3), 3)
         Else
-            SysExBuffer(List_Preset.SelectedIndex, pcaddr + 1) = CByte(j)
-            BitClear(SysExBuffer(List_Preset.SelectedIndex, pcaddr + 3), 3)
+            SysExBuffer(List_Preset.SelectedIndex, ccAddr + 1) = CByte(iCcNum)
+            BitClear(SysExBuffer(List_Preset.SelectedIndex, ccAddr + 3), 3)
         End If
-        SysExBuffer(List_Preset.SelectedIndex, pcaddr + 3) = CByte(BitResult)
+        SysExBuffer(List_Preset.SelectedIndex, ccAddr + 3) = CByte(BitResult)
         ' The value byte is written as it is, with no high-bit flag.
-        SysExBuffer(List_Preset.SelectedIndex, pcaddr + 2) = CByte(k)
+        SysExBuffer(List_Preset.SelectedIndex, ccAddr + 2) = CByte(iCcVal)
     End Sub
 
     Private Sub BpmPSel_CmbBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles BpmPSel_CmbBox.SelectedIndexChanged
@@ -516,15 +509,15 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' ire0 0 is the select and 1 is the tempo. The tempo is combo index + 40, split into byte 6 (1
+    ''' Field 0 is the select and 1 is the tempo. The tempo is combo index + 40, split into byte 6 (1
     ''' when 128 or more) and byte 7 (the rest), e.g. 150 gives 1 and 22. Byte 5 holds only 0 or 1,
     ''' and any select index other than 1 is stored as 0.
     ''' </summary>
-    Sub PresetBpmChanged(ByVal ire0 As Integer)
+    Sub PresetBpmChanged(ByVal field As Integer)
         Dim iPBpmArray(2) As Integer
 
         'Update
-        If ire0 = 0 Then
+        If field = 0 Then
             iPBpmArray(0) = SelectBpmP_CmbBox(0).SelectedIndex
             iPBpmArray(1) = PresetBpm(1)
         Else

@@ -24,96 +24,95 @@ Partial Public Class Form1
         GlobalCcChanged(10, 3)
     End Sub
     ''' <summary>
-    ''' Rebuilds one global CC entry, row ire0 of GlobalCc, after one of its four combos changed,
+    ''' Rebuilds one global CC entry, its row of GlobalCc, after one of its four combos changed,
     ''' then writes the packed bytes into row 510.
     ''' </summary>
-    Public Sub GlobalCcChanged(ByVal ire0 As Integer, ByVal ire1 As Integer)
+    Public Sub GlobalCcChanged(ByVal entry As Integer, ByVal field As Integer)
 
         '+++++++++++++++++++++++++++++++++++++++++++
         ' Edit_Name        GlobalCcChanged()
         ' 2011.04.25
         ' 機能：グローバルCC編集SysEx得
         '+++++++++++++++++++++++++++++++++++++++++++
-        Dim i1 As Integer
-        Dim ir01 As Integer
-        Dim ir02 As Integer
-        Dim ir03 As Integer
-        Dim ir11 As Integer
-        Dim ir12 As Integer
-        Dim ir13 As Integer
-        Dim ir14 As Integer
-        Dim ir15 As Integer
+        Dim channel As Integer
+        Dim number As Integer
+        Dim onValue As Integer
+        Dim offValue As Integer
+        Dim channelByte As Integer
+        Dim numberByte As Integer
+        Dim onByte As Integer
+        Dim offByte As Integer
 
-        ' Only the field named by ire1 (0 channel, 1 number, 2 on value, 3 off value) comes from
+        ' Only the given field (0 channel, 1 number, 2 on value, 3 off value) comes from
         ' its combo. The other three keep the values already in GlobalCc.
-        If ire1 = 0 Then
-            ir01 = SelectGCcCh_CmbBox(ire0).SelectedIndex
-            ir02 = GlobalCc(ire0, 1)
-            ir03 = GlobalCc(ire0, 2)
-            ir11 = GlobalCc(ire0, 3)
-        ElseIf ire1 = 1 Then
-            ir01 = GlobalCc(ire0, 0)
-            ir02 = SelectGCcNum_CmbBox(ire0).SelectedIndex
-            ir03 = GlobalCc(ire0, 2)
-            ir11 = GlobalCc(ire0, 3)
-        ElseIf ire1 = 2 Then
-            ir01 = GlobalCc(ire0, 0)
-            ir02 = GlobalCc(ire0, 1)
-            ir03 = SelectGCcVOn_CmbBox(ire0).SelectedIndex
-            ir11 = GlobalCc(ire0, 3)
+        If field = 0 Then
+            channel = SelectGCcCh_CmbBox(entry).SelectedIndex
+            number = GlobalCc(entry, 1)
+            onValue = GlobalCc(entry, 2)
+            offValue = GlobalCc(entry, 3)
+        ElseIf field = 1 Then
+            channel = GlobalCc(entry, 0)
+            number = SelectGCcNum_CmbBox(entry).SelectedIndex
+            onValue = GlobalCc(entry, 2)
+            offValue = GlobalCc(entry, 3)
+        ElseIf field = 2 Then
+            channel = GlobalCc(entry, 0)
+            number = GlobalCc(entry, 1)
+            onValue = SelectGCcVOn_CmbBox(entry).SelectedIndex
+            offValue = GlobalCc(entry, 3)
         Else
-            ir01 = GlobalCc(ire0, 0)
-            ir02 = GlobalCc(ire0, 1)
-            ir03 = GlobalCc(ire0, 2)
-            ir11 = SelectGCcVOff_CmbBox(ire0).SelectedIndex
+            channel = GlobalCc(entry, 0)
+            number = GlobalCc(entry, 1)
+            onValue = GlobalCc(entry, 2)
+            offValue = SelectGCcVOff_CmbBox(entry).SelectedIndex
         End If
 
-        GlobalCc(ire0, 0) = ir01
-        GlobalCc(ire0, 1) = ir02
-        GlobalCc(ire0, 2) = ir03
-        GlobalCc(ire0, 3) = ir11
+        GlobalCc(entry, 0) = channel
+        GlobalCc(entry, 1) = number
+        GlobalCc(entry, 2) = onValue
+        GlobalCc(entry, 3) = offValue
 
         'FSのBit配置変換
-        ir12 = ir01
-        ir13 = ir02
-        ir14 = ir03
-        ir15 = ir11
+        channelByte = channel
+        numberByte = number
+        onByte = onValue
+        offByte = offValue
 
         ' A selected index of 128 or more does not fit a 7-bit data byte, so it is flagged in the
         ' first byte instead and its own byte goes out as 0. The number uses bit 4, the on value
         ' bit 5 and the off value bit 6. The first byte starts as the channel index and carries
         ' these flags through BitSet/BitClear, read back via BitResult after each call. The Else
         ' clears the flag so a value moved back under 128 does not keep it.
-        If ir02 >= 128 Then
-            BitSet(ir12, 4)
-            ir12 = BitResult
-            ir13 = 0
-        Else : BitClear(ir12, 4)
-            ir12 = BitResult
+        If number >= 128 Then
+            BitSet(channelByte, 4)
+            channelByte = BitResult
+            numberByte = 0
+        Else : BitClear(channelByte, 4)
+            channelByte = BitResult
         End If
 
-        If ir03 >= 128 Then
-            BitSet(ir12, 5)
-            ir12 = BitResult
-            ir14 = 0
-        Else : BitClear(ir12, 5)
-            ir12 = BitResult
+        If onValue >= 128 Then
+            BitSet(channelByte, 5)
+            channelByte = BitResult
+            onByte = 0
+        Else : BitClear(channelByte, 5)
+            channelByte = BitResult
         End If
 
-        If ir11 >= 128 Then
-            BitSet(ir12, 6)
-            ir12 = BitResult
-            ir15 = 0
-        Else : BitClear(ir12, 6)
-            ir12 = BitResult
+        If offValue >= 128 Then
+            BitSet(channelByte, 6)
+            channelByte = BitResult
+            offByte = 0
+        Else : BitClear(channelByte, 6)
+            channelByte = BitResult
         End If
 
         ' Each global CC entry takes four bytes in row 510, starting at entry times 4, so entry 10
         ' fills bytes 40 to 43. Bytes 126 and 127 of the same row hold the MIDI settings.
-        SysExBuffer(510, (ire0 * 4)) = ir12
-        SysExBuffer(510, (ire0 * 4) + 1) = ir13
-        SysExBuffer(510, (ire0 * 4) + 2) = ir14
-        SysExBuffer(510, (ire0 * 4) + 3) = ir15
+        SysExBuffer(510, (entry * 4)) = channelByte
+        SysExBuffer(510, (entry * 4) + 1) = numberByte
+        SysExBuffer(510, (entry * 4) + 2) = onByte
+        SysExBuffer(510, (entry * 4) + 3) = offByte
     End Sub
 #End Region
 
@@ -181,10 +180,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Stores all 13 utility values and takes only entry ire0 from its combo. Row 511, bytes 0 to
-    ''' 12, is rewritten as one block.
+    ''' Stores all 13 utility values and takes only the given setting from its combo. Row 511,
+    ''' bytes 0 to 12, is rewritten as one block.
     ''' </summary>
-    Public Sub UtilityChanged(ByVal ire0 As Integer)
+    Public Sub UtilityChanged(ByVal setting As Integer)
 
         '+++++++++++++++++++++++++++++++++++++++++++
         ' Edit_Name        UtilityChanged()
@@ -192,26 +191,23 @@ Partial Public Class Form1
         ' 機能：Utility編集SysEx得
         '+++++++++++++++++++++++++++++++++++++++++++
         Dim i1 As Integer
-        Dim ira(13) As Integer
-        Dim ire1(13) As Integer
+        Dim values(13) As Integer
 
         For i1 = 0 To 12
-            If i1 = ire0 Then
-                ira(i1) = SelectUtilMenu_CmbBox(i1).SelectedIndex
+            If i1 = setting Then
+                values(i1) = SelectUtilMenu_CmbBox(i1).SelectedIndex
             Else
-                ira(i1) = Utility(i1)
+                values(i1) = Utility(i1)
             End If
 
         Next i1
 
         For i1 = 0 To 12
-            ire1(i1) = ira(i1)
-
-            Utility(i1) = ira(i1)
+            Utility(i1) = values(i1)
         Next
 
         For i1 = 0 To 12
-            SysExBuffer(511, i1) = ire1(i1)
+            SysExBuffer(511, i1) = values(i1)
         Next
     End Sub
 #End Region
@@ -219,34 +215,34 @@ Partial Public Class Form1
 #Region "Tempo Initialize"
 
     Private Sub BpmSBpm_CmbBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles BpmSBpm_CmbBox.SelectedIndexChanged
-        Dim ir1 As Integer
-        Dim ir2 As Integer
-        Dim ir3 As Integer
+        Dim song As Integer
+        Dim slot As Integer
+        Dim bpm As Integer
 
-        ir1 = List_Song.SelectedIndex
-        ir2 = List_PresetInSong.SelectedIndex
+        song = List_Song.SelectedIndex
+        slot = List_PresetInSong.SelectedIndex
         '+++++++++++++++++++++++++++++++++++++++++++
         ' Edit_Name        BpmSBpm_CmbBox_SelectedIndexChanged()
         ' 2011.04.25
         ' 機能：プリセットBPM
         '+++++++++++++++++++++++++++++++++++++++++++
-        ir3 = BpmSBpm_CmbBox.SelectedIndex
+        bpm = BpmSBpm_CmbBox.SelectedIndex
         ' Combo item 0 stands for 40 BPM, so the tempo is the index plus 40.
         ' List_PresetInSong_MouseClick subtracts the 40 again when reading it back.
-        ir3 = ir3 + 40
+        bpm = bpm + 40
 
         '2012.03.15
-        If ir3 >= &H80 Then
+        If bpm >= &H80 Then
             ' SysEx data bytes must stay below 0x80, so a tempo of 128 or more is split across two
             ' bytes: byte 2 holds 1 and byte 3 holds the rest. 140 BPM is stored as 1 and 12, and
             ' 100 BPM as 0 and 100. Byte 2 only ever receives 0 or 1. Song rows start at 361, and
             ' each preset slot in a song takes 8 bytes with the tempo at offsets 2 and 3. Slot 2
             ' of song 0 writes row 361, bytes 18 and 19.
-            SysExBuffer(ir1 + 361, (ir2 * 8) + 2) = 1
-            SysExBuffer(ir1 + 361, (ir2 * 8) + 3) = ir3 - 128
+            SysExBuffer(song + 361, (slot * 8) + 2) = 1
+            SysExBuffer(song + 361, (slot * 8) + 3) = bpm - 128
         Else
-            SysExBuffer(ir1 + 361, (ir2 * 8) + 2) = 0
-            SysExBuffer(ir1 + 361, (ir2 * 8) + 3) = ir3
+            SysExBuffer(song + 361, (slot * 8) + 2) = 0
+            SysExBuffer(song + 361, (slot * 8) + 3) = bpm
         End If
 
     End Sub
@@ -262,18 +258,16 @@ Partial Public Class Form1
     Private Sub PresetCopy_Btn_Click(sender As System.Object, e As System.EventArgs) Handles PresetCopy_Btn.Click
 
         Dim doCopy As Integer
-        Dim CopyTarget As String
         Dim IsOK As Integer
-        Dim targetIdx As Integer
-        Dim CopyTo As Integer
+        Dim sourceIdx As Integer
         Dim msg As String
 
-        targetIdx = List_Preset.SelectedIndex
+        sourceIdx = List_Preset.SelectedIndex
         msg = "           Do you really want to copy?"
 
-        ' MsgBox returns 6 for Yes and 7 for No, so subtracting 6 leaves 0 for Yes. doCopy = 0
+        ' MsgBox returns 6 for Yes and 7 for No, so subtracting vbYes leaves 0 for Yes. doCopy = 0
         ' means copy.
-        IsOK = (MsgBox(msg, MsgBoxStyle.YesNo, "WARNING") - 6)
+        IsOK = (MsgBox(msg, MsgBoxStyle.YesNo, "WARNING") - vbYes)
 
         Select Case IsOK
             Case 0
@@ -285,7 +279,7 @@ Partial Public Class Form1
             For i As Integer = 0 To 127
                 ' Presets use the buffer row equal to their list index, 128 bytes each. The whole
                 ' record, title included, overwrites the target slot.
-                SysExBuffer(PresetCopy, i) = SysExBuffer(targetIdx, i)
+                SysExBuffer(PresetCopy, i) = SysExBuffer(sourceIdx, i)
             Next
             ' There are four presets per bank, so index 5 reads BK02 PRST2 and index 37 reads BK10
             ' PRST2. Indexes up to 35 are banks 1 to 9 and get a leading 0. Index 360 is the
@@ -316,9 +310,9 @@ Partial Public Class Form1
 
     'プリセットNoが変更されたとき処理を実施
     Private Sub List_Preset_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles List_Preset.MouseClick
-        Dim ir201 As Integer
-        ir201 = List_Preset.SelectedIndex
-        PresetNumber = ir201
+        Dim preset As Integer
+        preset = List_Preset.SelectedIndex
+        PresetNumber = preset
         Display_Combination()
         Display_PresetPc()
         Display_PresetCc()
@@ -327,45 +321,45 @@ Partial Public Class Form1
         'プリセットタイトル表示
         TxtPresetTitle.Text = ""
         ' The box was cleared just above because PresetTitleChange appends.
-        PresetTitleChange(ir201)
+        PresetTitleChange(preset)
         SelectBit = 0
     End Sub
 
     'プリセットタイトル初期化
-    Public Sub PresetTitleChange(ByVal i_index As Integer)
+    Public Sub PresetTitleChange(ByVal preset As Integer)
 
         '+++++++++++++++++++++++++++++++++++++++++++
         ' Edit_Name        PresetTitleChange()
         ' 2011.04.25
         ' 機能：プリセットタイトル変更
         '+++++++++++++++++++++++++++++++++++++++++++
-        Dim hen1 As String
-        Dim hen2 As String
+        Dim title As String
+        Dim character As String
         Dim i As Integer
-        Dim ir1 As Integer
+        Dim code As Integer
 
         '変数初期化
-        hen1 = ""
-        hen2 = ""
+        title = ""
+        character = ""
 
         'プリセットタイトル取得
         For i = 0 To 11
             ' Preset titles are 12 bytes at offsets 112 to 123 of the preset row.
-            ir1 = SysExBuffer(i_index, 112 + i)
-            If (ir1 > &H1F) And (ir1 < &H7E) Then
-                hen2 = Chr(ir1)
+            code = SysExBuffer(preset, 112 + i)
+            If (code > &H1F) And (code < &H7E) Then
+                character = Chr(code)
 
             Else
-                hen2 = " "
+                character = " "
 
             End If
 
-            hen1 = hen1 & hen2
+            title = title & character
         Next i
 
         ' This appends to the box rather than replacing it, so callers clear the box first.
         ' Trailing padding spaces are dropped.
-        TxtPresetTitle.Text &= RTrim(hen1)
+        TxtPresetTitle.Text &= RTrim(title)
 
         TitleNumber.Text = CStr(Len(TxtPresetTitle.Text)) & " / 12 "
 
@@ -407,20 +401,15 @@ Partial Public Class Form1
         ' 機能：Preset Title書込
         '+++++++++++++++++++++++++++++++++++++++++++
 
-        Dim ir1 As Integer
-        Dim ir2 As Integer
-        Dim itmp1 As String
-        Dim itmp2 As String
-        Dim hen1 As Integer
-        Dim hen2 As String
-        Dim ir13 As Integer
+        Dim preset As Integer
+        Dim paddedTitle As String
+        Dim code As Integer
+        Dim position As Integer
 
-        ir1 = List_Preset.SelectedIndex
-        ir2 = 0
+        preset = List_Preset.SelectedIndex
 
         'プリセットタイトル文字列取得
-        itmp1 = RTrim(TxtPresetTitle.Text) & "                "
-        itmp2 = ""
+        paddedTitle = RTrim(TxtPresetTitle.Text) & "                "
 
         ' PresetNumber follows the list selection so it names the row being written.
         PresetNumber = List_Preset.SelectedIndex
@@ -428,28 +417,28 @@ Partial Public Class Form1
         ' The 16 padding spaces added above keep Mid from returning an empty string past the end
         ' of the text, since Asc of an empty string raises an error. An empty title is stored as
         ' 12 spaces.
-        For ir13 = 1 To 12
-            hen1 = Asc(Mid(itmp1, ir13, 1))
+        For position = 1 To 12
+            code = Asc(Mid(paddedTitle, position, 1))
 
             ' Only 0x20 to 0x7D are stored, and anything else, including non-ASCII characters,
             ' becomes a space. PresetTitleChange accepts the same range when reading back, so
             ' titles round-trip unchanged.
-            If hen1 < &H20 Or hen1 > &H7D Then
-                hen1 = &H20
+            If code < &H20 Or code > &H7D Then
+                code = &H20
             End If
 
             'タイトル文字デジット書込
-            SysExBuffer(ir1, 112 + ir13 - 1) = hen1
+            SysExBuffer(preset, 112 + position - 1) = code
 
-        Next ir13
+        Next position
 
         'プリセットタイトル表示書込
         If List_Preset.SelectedIndex <= 35 Then
-            List_Preset.Items(List_Preset.SelectedIndex) = " BK0" & CStr((ir1 \ 4) + 1) & " PRST" & CStr((ir1 Mod 4) + 1) & " : " & TxtPresetTitle.Text
-            List_AvPreset.Items(List_Preset.SelectedIndex) = " BK0" & CStr((ir1 \ 4) + 1) & " PRST" & CStr((ir1 Mod 4) + 1) & " : " & TxtPresetTitle.Text
+            List_Preset.Items(List_Preset.SelectedIndex) = " BK0" & CStr((preset \ 4) + 1) & " PRST" & CStr((preset Mod 4) + 1) & " : " & TxtPresetTitle.Text
+            List_AvPreset.Items(List_Preset.SelectedIndex) = " BK0" & CStr((preset \ 4) + 1) & " PRST" & CStr((preset Mod 4) + 1) & " : " & TxtPresetTitle.Text
         ElseIf List_Preset.SelectedIndex >= 36 And List_Preset.SelectedIndex < 360 Then
-            List_Preset.Items(List_Preset.SelectedIndex) = " BK" & CStr((ir1 \ 4) + 1) & " PRST" & CStr((ir1 Mod 4) + 1) & " : " & TxtPresetTitle.Text
-            List_AvPreset.Items(List_Preset.SelectedIndex) = " BK" & CStr((ir1 \ 4) + 1) & " PRST" & CStr((ir1 Mod 4) + 1) & " : " & TxtPresetTitle.Text
+            List_Preset.Items(List_Preset.SelectedIndex) = " BK" & CStr((preset \ 4) + 1) & " PRST" & CStr((preset Mod 4) + 1) & " : " & TxtPresetTitle.Text
+            List_AvPreset.Items(List_Preset.SelectedIndex) = " BK" & CStr((preset \ 4) + 1) & " PRST" & CStr((preset Mod 4) + 1) & " : " & TxtPresetTitle.Text
         Else
             List_Preset.Items(List_Preset.SelectedIndex) = " GLOB PRST  : " & TxtPresetTitle.Text
         End If
@@ -473,13 +462,13 @@ Partial Public Class Form1
 #Region "List Control"
     Private Sub List_Song_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles List_Song.MouseClick
         'Song No　変更処理
-        Dim ir201 As Integer
-        ir201 = List_Song.SelectedIndex
-        SongNumber = ir201
+        Dim song As Integer
+        song = List_Song.SelectedIndex
+        SongNumber = song
 
         'ソングタイトルの初期化
         TxtSongTitle.Text = ""
-        SongTitleChange(ir201)
+        SongTitleChange(song)
         ' The list is emptied so Display_PresetInSong fills it from no items.
         List_PresetInSong.Items.Clear()
         Display_PresetInSong()
@@ -487,37 +476,37 @@ Partial Public Class Form1
     End Sub
 
     'ソングタイトル初期化
-    Public Sub SongTitleChange(ByVal i_index As Integer)
+    Public Sub SongTitleChange(ByVal song As Integer)
 
         '+++++++++++++++++++++++++++++++++++++++++++
         ' Edit_Name        SongTitleChange()
         ' 2011.04.25
         ' 機能：ソングタイトル変更
         '+++++++++++++++++++++++++++++++++++++++++++
-        Dim hen1 As String
-        Dim hen2 As String
+        Dim title As String
+        Dim character As String
         Dim i As Integer
-        Dim ir1 As Integer
+        Dim code As Integer
 
         '変数初期化
-        hen1 = ""
-        hen2 = ""
+        title = ""
+        character = ""
 
         'ソングタイトル取得
         For i = 0 To 11
             ' Song rows start at 361 and set rows at 460, so song indexes must stay below 99 to
             ' avoid the set rows. Song and set titles both sit at offsets 48 to 59.
-            ir1 = SysExBuffer(i_index + 361, 48 + i)
-            If (ir1 > &H1F) And (ir1 < &H7E) Then
-                hen2 = Chr(ir1)
+            code = SysExBuffer(song + 361, 48 + i)
+            If (code > &H1F) And (code < &H7E) Then
+                character = Chr(code)
             Else
-                hen2 = " "
+                character = " "
             End If
 
-            hen1 = hen1 & hen2
+            title = title & character
         Next i
 
-        TxtSongTitle.Text &= RTrim(hen1)
+        TxtSongTitle.Text &= RTrim(title)
 
         SongTitleNumber.Text = CStr(Len(TxtSongTitle.Text)) & " / 12 "
 
@@ -559,53 +548,48 @@ Partial Public Class Form1
         ' 機能：Song Title書込
         '+++++++++++++++++++++++++++++++++++++++++++
 
-        Dim ir1 As Integer
-        Dim ir2 As Integer
-        Dim itmp1 As String
-        Dim itmp2 As String
-        Dim hen1 As Integer
-        Dim hen2 As String
-        Dim ir13 As Integer
+        Dim song As Integer
+        Dim paddedTitle As String
+        Dim code As Integer
+        Dim position As Integer
 
-        ir1 = List_Song.SelectedIndex
-        ir2 = 0
+        song = List_Song.SelectedIndex
 
         'ソングタイトル文字列取得
-        itmp1 = RTrim(TxtSongTitle.Text) & "                "
-        itmp2 = ""
+        paddedTitle = RTrim(TxtSongTitle.Text) & "                "
 
         SongNumber = List_Song.SelectedIndex
 
-        For ir13 = 1 To 12
-            hen1 = Asc(Mid(itmp1, ir13, 1))
+        For position = 1 To 12
+            code = Asc(Mid(paddedTitle, position, 1))
 
-            If hen1 < &H20 Or hen1 > &H7D Then
-                hen1 = &H20
+            If code < &H20 Or code > &H7D Then
+                code = &H20
             End If
 
             'タイトル文字デジット書込
-            SysExBuffer(ir1 + 361, 48 + ir13 - 1) = hen1
+            SysExBuffer(song + 361, 48 + position - 1) = code
 
-        Next ir13
+        Next position
 
         'ソングタイトル表示書込
         If List_Song.SelectedIndex < 9 Then
             ' Display numbers 1 to 9 get a leading 0, so index 4 reads SONG 05 and index 9 reads
             ' SONG 10.
-            List_Song.Items(List_Song.SelectedIndex) = " SONG 0" & CStr(ir1 + 1) & " : " & TxtSongTitle.Text
-            List_AvSong.Items(List_Song.SelectedIndex) = " SONG 0" & CStr(ir1 + 1) & " : " & TxtSongTitle.Text
+            List_Song.Items(List_Song.SelectedIndex) = " SONG 0" & CStr(song + 1) & " : " & TxtSongTitle.Text
+            List_AvSong.Items(List_Song.SelectedIndex) = " SONG 0" & CStr(song + 1) & " : " & TxtSongTitle.Text
         Else
-            List_Song.Items(List_Song.SelectedIndex) = " SONG " & CStr(ir1 + 1) & " : " & TxtSongTitle.Text
-            List_AvSong.Items(List_Song.SelectedIndex) = " SONG " & CStr(ir1 + 1) & " : " & TxtSongTitle.Text
+            List_Song.Items(List_Song.SelectedIndex) = " SONG " & CStr(song + 1) & " : " & TxtSongTitle.Text
+            List_AvSong.Items(List_Song.SelectedIndex) = " SONG " & CStr(song + 1) & " : " & TxtSongTitle.Text
         End If
 
         ' A song can sit in any of the 40 set slots, and every slot holding it gets the new label.
         For y As Integer = 0 To 39
             If SongInSet(y) = List_Song.SelectedIndex Then
                 If List_Song.SelectedIndex < 9 Then
-                    List_SongInSet.Items(y) = " SONG 0" & CStr(ir1 + 1) & " : " & TxtSongTitle.Text
+                    List_SongInSet.Items(y) = " SONG 0" & CStr(song + 1) & " : " & TxtSongTitle.Text
                 Else
-                    List_SongInSet.Items(y) = " SONG " & CStr(ir1 + 1) & " : " & TxtSongTitle.Text
+                    List_SongInSet.Items(y) = " SONG " & CStr(song + 1) & " : " & TxtSongTitle.Text
                 End If
 
             End If
@@ -622,16 +606,14 @@ Partial Public Class Form1
     Private Sub SongCopy_Btn_Click(sender As System.Object, e As System.EventArgs) Handles SongCopy_Btn.Click
 
         Dim doCopy As Integer
-        Dim CopyTarget As String
         Dim IsOK As Integer
-        Dim targetIdx As Integer
-        Dim CopyTo As Integer
+        Dim sourceIdx As Integer
         Dim msg As String
 
-        targetIdx = List_Song.SelectedIndex
+        sourceIdx = List_Song.SelectedIndex
         msg = "           Do you really want to copy?"
 
-        IsOK = (MsgBox(msg, MsgBoxStyle.YesNo, "WARNING") - 6)
+        IsOK = (MsgBox(msg, MsgBoxStyle.YesNo, "WARNING") - vbYes)
 
         Select Case IsOK
             Case 0
@@ -642,7 +624,7 @@ Partial Public Class Form1
         If doCopy = 0 Then
             For i As Integer = 0 To 127
                 ' Song records are 128 bytes at row 361 plus the song index.
-                SysExBuffer(SongCopy + 361, i) = SysExBuffer(targetIdx + 361, i)
+                SysExBuffer(SongCopy + 361, i) = SysExBuffer(sourceIdx + 361, i)
             Next
 
             If SongCopy < 9 Then
@@ -681,16 +663,14 @@ Partial Public Class Form1
     Private Sub SetCopy_Btn_Click(sender As System.Object, e As System.EventArgs) Handles SetCopy_Btn.Click
 
         Dim doCopy As Integer
-        Dim CopyTarget As String
         Dim IsOK As Integer
-        Dim targetIdx As Integer
-        Dim CopyTo As Integer
+        Dim sourceIdx As Integer
         Dim msg As String
 
-        targetIdx = List_Set.SelectedIndex
+        sourceIdx = List_Set.SelectedIndex
         msg = "           Do you really want to copy?"
 
-        IsOK = (MsgBox(msg, MsgBoxStyle.YesNo, "WARNING") - 6)
+        IsOK = (MsgBox(msg, MsgBoxStyle.YesNo, "WARNING") - vbYes)
 
         Select Case IsOK
             Case 0
@@ -701,7 +681,7 @@ Partial Public Class Form1
         If doCopy = 0 Then
             For i As Integer = 0 To 127
                 ' Set records are 128 bytes at row 460 plus the set index.
-                SysExBuffer(SetCopy + 460, i) = SysExBuffer(targetIdx + 460, i)
+                SysExBuffer(SetCopy + 460, i) = SysExBuffer(sourceIdx + 460, i)
             Next
 
             If SetCopy < 9 Then
@@ -749,86 +729,81 @@ Partial Public Class Form1
         ' 機能：Set Title書込
         '+++++++++++++++++++++++++++++++++++++++++++
 
-        Dim ir1 As Integer
-        Dim ir2 As Integer
-        Dim itmp1 As String
-        Dim itmp2 As String
-        Dim hen1 As Integer
-        Dim hen2 As String
-        Dim ir13 As Integer
+        Dim setIndex As Integer
+        Dim paddedTitle As String
+        Dim code As Integer
+        Dim position As Integer
 
-        ir1 = List_Set.SelectedIndex
-        ir2 = 0
+        setIndex = List_Set.SelectedIndex
 
         'セットタイトル文字列取得
-        itmp1 = RTrim(TxtSetTitle.Text) & "                "
-        itmp2 = ""
+        paddedTitle = RTrim(TxtSetTitle.Text) & "                "
 
         SetNumber = List_Set.SelectedIndex
 
-        For ir13 = 1 To 12
-            hen1 = Asc(Mid(itmp1, ir13, 1))
+        For position = 1 To 12
+            code = Asc(Mid(paddedTitle, position, 1))
 
-            If hen1 < &H20 Or hen1 > &H7D Then
-                hen1 = &H20
+            If code < &H20 Or code > &H7D Then
+                code = &H20
             End If
 
             'タイトル文字デジット書込
-            SysExBuffer(ir1 + 460, 48 + ir13 - 1) = hen1
+            SysExBuffer(setIndex + 460, 48 + position - 1) = code
 
-        Next ir13
+        Next position
 
         'セットタイトル表示書込
         If List_Set.SelectedIndex < 9 Then
-            List_Set.Items(List_Set.SelectedIndex) = " SET 0" & CStr(ir1 + 1) & " : " & TxtSetTitle.Text
+            List_Set.Items(List_Set.SelectedIndex) = " SET 0" & CStr(setIndex + 1) & " : " & TxtSetTitle.Text
         Else
-            List_Set.Items(List_Set.SelectedIndex) = " SET " & CStr(ir1 + 1) & " : " & TxtSetTitle.Text
+            List_Set.Items(List_Set.SelectedIndex) = " SET " & CStr(setIndex + 1) & " : " & TxtSetTitle.Text
         End If
     End Sub
 
     Private Sub List_Set_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles List_Set.MouseClick
         'Set No　変更処理
-        Dim ir201 As Integer
-        ir201 = List_Set.SelectedIndex
-        SetNumber = ir201
+        Dim setIndex As Integer
+        setIndex = List_Set.SelectedIndex
+        SetNumber = setIndex
 
         'セットタイトルの初期化
         TxtSetTitle.Text = ""
-        SetTitleChange(ir201)
+        SetTitleChange(setIndex)
         List_SongInSet.Items.Clear()
         Display_SongInSet()
     End Sub
 
     'セットタイトル初期化
-    Public Sub SetTitleChange(ByVal i_index As Integer)
+    Public Sub SetTitleChange(ByVal setIndex As Integer)
 
         '+++++++++++++++++++++++++++++++++++++++++++
         ' Edit_Name        SetTitleChange()
         ' 2011.04.25
         ' 機能：セットタイトル変更
         '+++++++++++++++++++++++++++++++++++++++++++
-        Dim hen1 As String
-        Dim hen2 As String
+        Dim title As String
+        Dim character As String
         Dim i As Integer
-        Dim ir1 As Integer
+        Dim code As Integer
 
         '変数初期化
-        hen1 = ""
-        hen2 = ""
+        title = ""
+        character = ""
 
         'セットタイトル取得
         For i = 0 To 11
-            ir1 = SysExBuffer(i_index + 460, 48 + i)
-            If (ir1 > &H1F) And (ir1 < &H7E) Then
-                hen2 = Chr(ir1)
+            code = SysExBuffer(setIndex + 460, 48 + i)
+            If (code > &H1F) And (code < &H7E) Then
+                character = Chr(code)
             Else
-                hen2 = " "
+                character = " "
             End If
 
-            hen1 = hen1 & hen2
+            title = title & character
         Next i
 
-        TxtSetTitle.Text &= RTrim(hen1)
+        TxtSetTitle.Text &= RTrim(title)
 
         SetTitleNumber.Text = CStr(Len(TxtSetTitle.Text)) & " / 12 "
 
@@ -840,23 +815,22 @@ Partial Public Class Form1
     ' BPM_S_BPM Preset in Song BPM SET
     Private Sub List_PresetInSong_MouseClick(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles List_PresetInSong.MouseClick
 
-        Dim ir1 As Integer
-        Dim ir2 As Integer
-        Dim ir3 As Integer
-        Dim ir4 As Integer
-        Dim ir5 As Integer
+        Dim song As Integer
+        Dim slot As Integer
+        Dim bpmHigh As Integer
+        Dim bpmLow As Integer
 
-        ir1 = List_Song.SelectedIndex
-        ir2 = List_PresetInSong.SelectedIndex
+        song = List_Song.SelectedIndex
+        slot = List_PresetInSong.SelectedIndex
         ' PresetInSong holds the preset number for each slot of the current song, so the
         ' available-preset list follows the clicked slot.
-        List_AvPreset.SelectedIndex = PresetInSong(ir2)
-        ir4 = SysExBuffer(ir1 + 361, (ir2 * 8) + 2)
-        ir5 = SysExBuffer(ir1 + 361, (ir2 * 8) + 3)
+        List_AvPreset.SelectedIndex = PresetInSong(slot)
+        bpmHigh = SysExBuffer(song + 361, (slot * 8) + 2)
+        bpmLow = SysExBuffer(song + 361, (slot * 8) + 3)
         ' This reverses the split made in BpmSBpm_CmbBox_SelectedIndexChanged, so 1 and 12 give
         ' 140. The stored tempo must be at least 40 and within the combo's items, or the item
         ' lookup below fails.
-        SongBpm = ir4 * &H80 + ir5
+        SongBpm = bpmHigh * &H80 + bpmLow
 
         BpmSBpm_CmbBox.Text = CStr(BpmSBpm_CmbBox.Items(SongBpm - 40))
 

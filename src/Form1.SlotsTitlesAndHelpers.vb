@@ -9,9 +9,9 @@ Partial Public Class Form1
         Dim SelectedSong As Integer = List_Song.SelectedIndex
         Dim SelectedPresetInSong As Integer = List_PresetInSong.SelectedIndex
         Dim SelectedAvPreset As Integer = List_AvPreset.SelectedIndex
-        Dim AsciTxt_Receive As Integer = 0
-        Dim P_Asci_Text As String = ""
-        Dim P_Send_Text As String = ""
+        Dim code As Integer = 0
+        Dim character As String = ""
+        Dim title As String = ""
         ' With no song, slot or preset selected there is nothing to fill.
         If SelectedSong < 0 Or SelectedPresetInSong < 0 Or SelectedAvPreset < 0 Then Exit Sub
         ' Splits the flat preset index into two 7-bit parts for the memory image. For example,
@@ -27,22 +27,18 @@ Partial Public Class Form1
         ' Bnk and Prst.
         PresetInSong(SelectedPresetInSong) = SelectedAvPreset
 
-        Prst = 0
-        ' Prst is reused as the character counter. Its preset value has already been stored above.
-        For Prst = 0 To 11
+        For position = 0 To 11
             ' A preset's name is the 12 bytes at offsets 112 to 123 of its row. Any byte outside
             ' 32 to 125 is shown as a space.
-            AsciTxt_Receive = SysExBuffer(SelectedAvPreset, 112 + Prst)
-            If AsciTxt_Receive > 31 And AsciTxt_Receive < 126 Then
-                P_Asci_Text = Chr(AsciTxt_Receive)
+            code = SysExBuffer(SelectedAvPreset, 112 + position)
+            If code > 31 And code < 126 Then
+                character = Chr(code)
             Else
-                P_Asci_Text = " "
+                character = " "
             End If
-            P_Send_Text = P_Send_Text & P_Asci_Text
-        Next Prst
-        List_PresetInSong.Items.Item(SelectedPresetInSong) = " PRST" & SelectedPresetInSong + 1 & " : " & P_Send_Text
-        P_Asci_Text = ""
-        P_Send_Text = ""
+            title = title & character
+        Next position
+        List_PresetInSong.Items.Item(SelectedPresetInSong) = " PRST" & SelectedPresetInSong + 1 & " : " & title
     End Sub
 
     Private Sub List_SongInSet_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles List_SongInSet.MouseClick
@@ -83,30 +79,29 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Titles are stored as exactly 8 bytes each in row 501, at offset ire0 * 8. Indexes 0 to 9
+    ''' Titles are stored as exactly 8 bytes each in row 501, at offset index * 8. Indexes 0 to 9
     ''' fill offsets 0 to 79.
     ''' </summary>
-    Public Sub WriteIaTitle(ByVal ire0 As Integer)
-        Dim AsciTxt_Receive As Integer
+    Public Sub WriteIaTitle(ByVal index As Integer)
+        Dim code As Integer
         ' Text longer than 8 characters is cut back in the box itself, so the box, the label and
         ' the stored bytes all agree.
-        If Len(SelectIaTitle_TxtBox(ire0).Text) > 8 Then
-            SelectIaTitle_TxtBox(ire0).Text = Mid(SelectIaTitle_TxtBox(ire0).Text, 1, 8)
+        If Len(SelectIaTitle_TxtBox(index).Text) > 8 Then
+            SelectIaTitle_TxtBox(index).Text = Mid(SelectIaTitle_TxtBox(index).Text, 1, 8)
         End If
         ' The trailing spaces make sure Mid finds a character at all 8 positions, even when the
         ' box is empty. Unused positions are stored as 32.
-        Dim tempTitle As String = RTrim(SelectIaTitle_TxtBox(ire0).Text) & "                "
-        Dim Moji_Asci As String = ""
-        For ire1 = 1 To 8
-            AsciTxt_Receive = Asc(Mid(tempTitle, ire1, 1))
+        Dim tempTitle As String = RTrim(SelectIaTitle_TxtBox(index).Text) & "                "
+        For position = 1 To 8
+            code = Asc(Mid(tempTitle, position, 1))
             ' Characters outside 32 to 125 are stored as a space, which keeps every stored byte
             ' below 128.
-            If AsciTxt_Receive < 32 Or AsciTxt_Receive > 125 Then
-                AsciTxt_Receive = 32
+            If code < 32 Or code > 125 Then
+                code = 32
             End If
-            SysExBuffer(501, ire0 * 8 + ire1 - 1) = AsciTxt_Receive
-        Next ire1
-        SelectIa_Label(ire0).Text = SelectIaTitle_TxtBox(ire0).Text
+            SysExBuffer(501, index * 8 + position - 1) = code
+        Next position
+        SelectIa_Label(index).Text = SelectIaTitle_TxtBox(index).Text
     End Sub
 
     Private Sub PC1TextBox_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles PC1TextBox.KeyUp
@@ -126,20 +121,19 @@ Partial Public Class Form1
     ''' Program change titles take 8 bytes each at offsets 0 to 31 of row 500. They follow the same
     ''' truncate, pad and filter rules as WriteIaTitle.
     ''' </summary>
-    Public Sub WritePcTitle(ByVal ire0 As Integer)
-        Dim AsciTxt_Receive As Integer
-        If Len(SelectPcTitle_TxtBox(ire0).Text) > 8 Then
-            SelectPcTitle_TxtBox(ire0).Text = Mid(SelectPcTitle_TxtBox(ire0).Text, 1, 8)
+    Public Sub WritePcTitle(ByVal index As Integer)
+        Dim code As Integer
+        If Len(SelectPcTitle_TxtBox(index).Text) > 8 Then
+            SelectPcTitle_TxtBox(index).Text = Mid(SelectPcTitle_TxtBox(index).Text, 1, 8)
         End If
-        Dim tempTitle As String = RTrim(SelectPcTitle_TxtBox(ire0).Text) & "                "
-        Dim Moji_Asci As String = ""
-        For ire1 = 1 To 8
-            AsciTxt_Receive = Asc(Mid(tempTitle, ire1, 1))
-            If AsciTxt_Receive < 32 Or AsciTxt_Receive > 125 Then
-                AsciTxt_Receive = 32
+        Dim tempTitle As String = RTrim(SelectPcTitle_TxtBox(index).Text) & "                "
+        For position = 1 To 8
+            code = Asc(Mid(tempTitle, position, 1))
+            If code < 32 Or code > 125 Then
+                code = 32
             End If
-            SysExBuffer(500, ire0 * 8 + ire1 - 1) = AsciTxt_Receive
-        Next ire1
+            SysExBuffer(500, index * 8 + position - 1) = code
+        Next position
     End Sub
 
 
@@ -160,29 +154,28 @@ Partial Public Class Form1
     ''' Control change titles share row 500 with the program change titles, starting at offset 64.
     ''' Indexes 0 to 3 fill offsets 64 to 95.
     ''' </summary>
-    Public Sub WriteCcTitle(ByVal ire0 As Integer)
-        Dim AsciTxt_Receive As Integer
-        If Len(SelectCcTitle_TxtBox(ire0).Text) > 8 Then
-            SelectCcTitle_TxtBox(ire0).Text = Mid(SelectCcTitle_TxtBox(ire0).Text, 1, 8)
+    Public Sub WriteCcTitle(ByVal index As Integer)
+        Dim code As Integer
+        If Len(SelectCcTitle_TxtBox(index).Text) > 8 Then
+            SelectCcTitle_TxtBox(index).Text = Mid(SelectCcTitle_TxtBox(index).Text, 1, 8)
         End If
-        Dim tempTitle As String = RTrim(SelectCcTitle_TxtBox(ire0).Text) & "                "
-        Dim Moji_Asci As String = ""
-        For ire1 = 1 To 8
-            AsciTxt_Receive = Asc(Mid(tempTitle, ire1, 1))
-            If AsciTxt_Receive < 32 Or AsciTxt_Receive > 125 Then
-                AsciTxt_Receive = 32
+        Dim tempTitle As String = RTrim(SelectCcTitle_TxtBox(index).Text) & "                "
+        For position = 1 To 8
+            code = Asc(Mid(tempTitle, position, 1))
+            If code < 32 Or code > 125 Then
+                code = 32
             End If
-            SysExBuffer(500, ire0 * 8 + 64 + ire1 - 1) = AsciTxt_Receive
-        Next ire1
+            SysExBuffer(500, index * 8 + 64 + position - 1) = code
+        Next position
     End Sub
 
     Private Sub List_AvSong_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles List_AvSong.MouseDoubleClick
         Dim SelectedSet As Integer = List_Set.SelectedIndex
         Dim SelectedSongInSet As Integer = List_SongInSet.SelectedIndex
         Dim SelectedAvSong As Integer = List_AvSong.SelectedIndex
-        Dim AsciTxt_Receive As Integer = 0
-        Dim S_Asci_Text As String = ""
-        Dim S_Send_Text As String = ""
+        Dim code As Integer = 0
+        Dim character As String = ""
+        Dim title As String = ""
         ' With no set, slot or song selected there is nothing to fill.
         If SelectedSet < 0 Or SelectedSongInSet < 0 Or SelectedAvSong < 0 Then Exit Sub
 
@@ -190,91 +183,86 @@ Partial Public Class Form1
         SysExBuffer(SelectedSet + 460, SelectedSongInSet) = SelectedAvSong
         SongInSet(SelectedSongInSet) = SelectedAvSong
 
-        Dim sg12 = 0
-        For sg12 = 0 To 11
+        Dim position = 0
+        For position = 0 To 11
             ' A song's name is the 12 bytes at offsets 48 to 59 of its row (361 plus the song
             ' index).
-            AsciTxt_Receive = SysExBuffer(SelectedAvSong + 361, 48 + sg12)
-            If AsciTxt_Receive > 31 And AsciTxt_Receive < 126 Then
-                S_Asci_Text = Chr(AsciTxt_Receive)
+            code = SysExBuffer(SelectedAvSong + 361, 48 + position)
+            If code > 31 And code < 126 Then
+                character = Chr(code)
             Else
-                S_Asci_Text = " "
+                character = " "
             End If
-            S_Send_Text = S_Send_Text & S_Asci_Text
-        Next sg12
+            title = title & character
+        Next position
 
         ' Slot numbers are padded to two digits to match the labels built in ComboBox_Ini, for
         ' example " SONG 07".
         If SelectedSongInSet < 9 Then
-            List_SongInSet.Items.Item(SelectedSongInSet) = " SONG 0" & SelectedSongInSet + 1 & " : " & S_Send_Text
+            List_SongInSet.Items.Item(SelectedSongInSet) = " SONG 0" & SelectedSongInSet + 1 & " : " & title
         Else
-            List_SongInSet.Items.Item(SelectedSongInSet) = " SONG " & SelectedSongInSet + 1 & " : " & S_Send_Text
+            List_SongInSet.Items.Item(SelectedSongInSet) = " SONG " & SelectedSongInSet + 1 & " : " & title
         End If
-        S_Asci_Text = ""
-        S_Send_Text = ""
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The text is converted to a row number. Text that is not a number makes this conversion
         ' throw.
-        Dim dist As Integer = TextBox1.Text
-        Dim hex0 As String = ""
-        Dim hex1 As String = ""
-        Dim hex2 As String = ""
-        Dim hex3 As String = ""
+        Dim row As Integer = TextBox1.Text
+        Dim dump As String = ""
         ' Dumps the first 128 bytes of the row, 16 per group. Each entry is a three-digit decimal
         ' offset and an at-least-two-digit hex value, for example "005:0A".
-        For ire1 = 0 To 7
-            For ire2 = 0 To 15
-                Dim step1 As Integer = ire1 * 16 + ire2
-                If step1 < 10 Then
-                    If Len(Hex(SysExBuffer(dist, step1))) = 1 Then
-                        hex0 = hex0 & "00" & step1 & ":0" & Hex(SysExBuffer(dist, step1)) & "   "
+        For group = 0 To 7
+            For column = 0 To 15
+                Dim offset As Integer = group * 16 + column
+                If offset < 10 Then
+                    If Len(Hex(SysExBuffer(row, offset))) = 1 Then
+                        dump = dump & "00" & offset & ":0" & Hex(SysExBuffer(row, offset)) & "   "
                     Else
-                        hex0 = hex0 & "00" & step1 & ":" & Hex(SysExBuffer(dist, step1)) & "   "
+                        dump = dump & "00" & offset & ":" & Hex(SysExBuffer(row, offset)) & "   "
                     End If
-                ElseIf step1 >= 10 And step1 <= 99 Then
-                    If Len(Hex(SysExBuffer(dist, step1))) = 1 Then
-                        hex0 = hex0 & "0" & step1 & ":0" & Hex(SysExBuffer(dist, step1)) & "   "
+                ElseIf offset >= 10 And offset <= 99 Then
+                    If Len(Hex(SysExBuffer(row, offset))) = 1 Then
+                        dump = dump & "0" & offset & ":0" & Hex(SysExBuffer(row, offset)) & "   "
                     Else
-                        hex0 = hex0 & "0" & step1 & ":" & Hex(SysExBuffer(dist, step1)) & "   "
+                        dump = dump & "0" & offset & ":" & Hex(SysExBuffer(row, offset)) & "   "
                     End If
                 Else
-                    If Len(Hex(SysExBuffer(dist, step1))) = 1 Then
-                        hex0 = hex0 & step1 & ":0" & Hex(SysExBuffer(dist, step1)) & "   "
+                    If Len(Hex(SysExBuffer(row, offset))) = 1 Then
+                        dump = dump & offset & ":0" & Hex(SysExBuffer(row, offset)) & "   "
                     Else
-                        hex0 = hex0 & step1 & ":" & Hex(SysExBuffer(dist, step1)) & "   "
+                        dump = dump & offset & ":" & Hex(SysExBuffer(row, offset)) & "   "
                     End If
                 End If
-            Next ire2
-        Next ire1
-        RichTextBox1.Text = hex0
+            Next column
+        Next group
+        RichTextBox1.Text = dump
     End Sub
 
     Private Sub L1ChkBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles L5ChkBox.Click, L4ChkBox.Click, L3ChkBox.Click, L2ChkBox.Click, L1ChkBox.Click
         Dim IaCheck(5) As Integer
-        For ire0 = 0 To 4
-            If SelectIa_ChkBox(ire0).Checked = True Then
-                IaCheck(ire0) = 1
+        For box = 0 To 4
+            If SelectIa_ChkBox(box).Checked = True Then
+                IaCheck(box) = 1
             Else
-                IaCheck(ire0) = 0
+                IaCheck(box) = 0
             End If
-        Next ire0
+        Next box
         ' Byte 0 of the preset row packs the five loop check boxes, with box 0 as bit 0 up to box
         ' 4 as bit 4. For example, boxes 0 and 2 checked give 1 + 4 = 5.
         SysExBuffer(List_Preset.SelectedIndex, 0) = IaCheck(0) * 1 + IaCheck(1) * 2 + IaCheck(2) * 4 + IaCheck(3) * 8 + IaCheck(4) * 16
     End Sub
 
-    Private Sub OLCkBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ChkBox.Click, C2ChkBox.Click, C1ChkBox.Click, F1ChkBox.Click, F2ChkBox.Click
+    Private Sub F1ChkBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C3ChkBox.Click, C2ChkBox.Click, C1ChkBox.Click, F1ChkBox.Click, F2ChkBox.Click
         Dim IaCheck(4) As Integer
 
-        For ire0 = 0 To 4
-            If SelectIa_ChkBox(ire0 + 5).Checked = True Then
-                IaCheck(ire0) = 1
+        For box = 0 To 4
+            If SelectIa_ChkBox(box + 5).Checked = True Then
+                IaCheck(box) = 1
             Else
-                IaCheck(ire0) = 0
+                IaCheck(box) = 0
             End If
-        Next ire0
+        Next box
         ' Byte 1 packs check boxes 5 to 9 the same way, with box 5 as bit 0. The largest value is
         ' 31.
         SysExBuffer(List_Preset.SelectedIndex, 1) = IaCheck(0) * 1 + IaCheck(1) * 2 + IaCheck(2) * 4 + IaCheck(3) * 8 + IaCheck(4) * 16
@@ -291,54 +279,54 @@ Partial Public Class Form1
         BpmPSel_CmbBox.Items.Add("GLB")
         ' MSB, LSB, number and value lists hold 0 to 127 at indexes 0 to 127. The program number
         ' is shown as 1 to 128 but its index is still 0 to 127.
-        For ire0 = 0 To 127
-            For ire1 = 0 To 3
-                SelectPcMsb_CmbBox(ire1).Items.Add(ire0)
-                SelectPcLsb_CmbBox(ire1).Items.Add(ire0)
-                SelectPcNum_CmbBox(ire1).Items.Add(ire0 + 1)
-                SelectCcNum_CmbBox(ire1).Items.Add(ire0)
-                SelectCcVal_CmbBox(ire1).Items.Add(ire0)
-            Next ire1
-        Next ire0
+        For value = 0 To 127
+            For box = 0 To 3
+                SelectPcMsb_CmbBox(box).Items.Add(value)
+                SelectPcLsb_CmbBox(box).Items.Add(value)
+                SelectPcNum_CmbBox(box).Items.Add(value + 1)
+                SelectCcNum_CmbBox(box).Items.Add(value)
+                SelectCcVal_CmbBox(box).Items.Add(value)
+            Next box
+        Next value
         ' "OFF" lands at index 128, just above the 7-bit range.
-        For ire0 = 0 To 3
-            SelectPcMsb_CmbBox(ire0).Items.Add("OFF")
-            SelectPcLsb_CmbBox(ire0).Items.Add("OFF")
-            SelectPcNum_CmbBox(ire0).Items.Add("OFF")
-            SelectCcNum_CmbBox(ire0).Items.Add("OFF")
-        Next ire0
+        For box = 0 To 3
+            SelectPcMsb_CmbBox(box).Items.Add("OFF")
+            SelectPcLsb_CmbBox(box).Items.Add("OFF")
+            SelectPcNum_CmbBox(box).Items.Add("OFF")
+            SelectCcNum_CmbBox(box).Items.Add("OFF")
+        Next box
         ' Channels 1 to 16 sit at indexes 0 to 15.
-        For ire0 = 1 To 16
-            For ire1 = 0 To 3
-                SelectPcCh_CmbBox(ire1).Items.Add(ire0)
-                SelectCcCh_CmbBox(ire1).Items.Add(ire0)
-            Next ire1
-        Next ire0
+        For channel = 1 To 16
+            For box = 0 To 3
+                SelectPcCh_CmbBox(box).Items.Add(channel)
+                SelectCcCh_CmbBox(box).Items.Add(channel)
+            Next box
+        Next channel
         ' BPM 40 to 209 sits at indexes 0 to 169, so the index equals BPM minus 40. "OFF" is at
         ' index 170.
-        For ire0 = 40 To 209
-            BpmPBpm_CmbBox.Items.Add(ire0)
-        Next ire0
+        For bpm = 40 To 209
+            BpmPBpm_CmbBox.Items.Add(bpm)
+        Next bpm
         BpmPBpm_CmbBox.Items.Add("OFF")
         'Global Ctrl Change
-        For ire0 = 0 To 127
-            For ire1 = 0 To 10
-                SelectGCcNum_CmbBox(ire1).Items.Add(ire0)
-                SelectGCcVOn_CmbBox(ire1).Items.Add(ire0)
-                SelectGCcVOff_CmbBox(ire1).Items.Add(ire0)
-            Next ire1
-        Next ire0
-        For ire1 = 0 To 10
-            SelectGCcNum_CmbBox(ire1).Items.Add("OFF")
-            SelectGCcVOn_CmbBox(ire1).Items.Add("OFF")
-            SelectGCcVOff_CmbBox(ire1).Items.Add("OFF")
-        Next ire1
-        For ire2 = 1 To 16
-            For ire1 = 0 To 10
-                SelectGCcCh_CmbBox(ire1).Items.Add(ire2)
-            Next ire1
-            MidiInCh_CmbBox.Items.Add(ire2)
-        Next ire2
+        For value = 0 To 127
+            For box = 0 To 10
+                SelectGCcNum_CmbBox(box).Items.Add(value)
+                SelectGCcVOn_CmbBox(box).Items.Add(value)
+                SelectGCcVOff_CmbBox(box).Items.Add(value)
+            Next box
+        Next value
+        For box = 0 To 10
+            SelectGCcNum_CmbBox(box).Items.Add("OFF")
+            SelectGCcVOn_CmbBox(box).Items.Add("OFF")
+            SelectGCcVOff_CmbBox(box).Items.Add("OFF")
+        Next box
+        For channel = 1 To 16
+            For box = 0 To 10
+                SelectGCcCh_CmbBox(box).Items.Add(channel)
+            Next box
+            MidiInCh_CmbBox.Items.Add(channel)
+        Next channel
         'Midi In CH
         MidiInCh_CmbBox.Items.Add("--")
         'Midi Out Thru
@@ -347,14 +335,14 @@ Partial Public Class Form1
         'Utility
         UtilOpMode_CmbBox.Items.Add("PRESET")
         UtilOpMode_CmbBox.Items.Add("SONG")
-        For ire0 = 1 To 40
-            UtilOpMode_CmbBox.Items.Add("SET " & ire0)
-        Next ire0
+        For setNumber = 1 To 40
+            UtilOpMode_CmbBox.Items.Add("SET " & setNumber)
+        Next setNumber
         UtilClickless_CmbBox.Items.Add("OFF")
         UtilClickless_CmbBox.Items.Add("ON")
-        For ire0 = 1 To 90
-            UtilMaxBankNum_CmbBox.Items.Add(ire0)
-        Next ire0
+        For bank = 1 To 90
+            UtilMaxBankNum_CmbBox.Items.Add(bank)
+        Next bank
         UtilLpOnMute_CmbBox.Items.Add("NO ASSIGN")
         UtilLpOnMute_CmbBox.Items.Add("LOOP1")
         UtilLpOnMute_CmbBox.Items.Add("LOOP2")
@@ -390,35 +378,35 @@ Partial Public Class Form1
         UtilFs2_CmbBox.Items.Add("MOMENTARY")
         UtilFs2_CmbBox.Items.Add("REV LATCH")
         'Item Copy
-        For ire0 = 1 To 90
-            For ire1 = 1 To 4
-                If ire0 < 10 Then
-                    PresetCopy_CmbBox.Items.Add(" BK0" & ire0 & " PRST" & ire1)
+        For bank = 1 To 90
+            For preset = 1 To 4
+                If bank < 10 Then
+                    PresetCopy_CmbBox.Items.Add(" BK0" & bank & " PRST" & preset)
                 Else
-                    PresetCopy_CmbBox.Items.Add(" BK" & ire0 & " PRST" & ire1)
+                    PresetCopy_CmbBox.Items.Add(" BK" & bank & " PRST" & preset)
                 End If
-            Next ire1
-        Next ire0
+            Next preset
+        Next bank
         PresetCopy_CmbBox.Items.Add(" GLOB PRST")
         ' 99 songs occupy rows 361 to 459, so set rows begin at row 460.
-        For ire0 = 1 To 99
-            If ire0 < 10 Then
-                SongCopy_CmbBox.Items.Add(" SONG 0" & ire0)
+        For song = 1 To 99
+            If song < 10 Then
+                SongCopy_CmbBox.Items.Add(" SONG 0" & song)
             Else
-                SongCopy_CmbBox.Items.Add(" SONG " & ire0)
+                SongCopy_CmbBox.Items.Add(" SONG " & song)
             End If
-        Next ire0
-        For ire0 = 1 To 40
-            If ire0 < 10 Then
-                SetCopy_CmbBox.Items.Add(" SET 0" & ire0)
+        Next song
+        For setNumber = 1 To 40
+            If setNumber < 10 Then
+                SetCopy_CmbBox.Items.Add(" SET 0" & setNumber)
             Else
-                SetCopy_CmbBox.Items.Add(" SET " & ire0)
+                SetCopy_CmbBox.Items.Add(" SET " & setNumber)
             End If
-        Next ire0
+        Next setNumber
         'SONG
-        For ire0 = 40 To 209
-            BpmSBpm_CmbBox.Items.Add(ire0)
-        Next ire0
+        For bpm = 40 To 209
+            BpmSBpm_CmbBox.Items.Add(bpm)
+        Next bpm
         ' After BPM 40 to 209, "PST" is at index 170 and "GLB" at index 171.
         BpmSBpm_CmbBox.Items.Add("PST")
         BpmSBpm_CmbBox.Items.Add("GLB")
@@ -427,7 +415,7 @@ Partial Public Class Form1
 
     'BIT TEST
 
-    Public Sub BitTest(ByVal ire0 As Integer, ByVal ire1 As Integer)
+    Public Sub BitTest(ByVal value As Integer, ByVal bit As Integer)
         Dim BitMask(7) As Integer
         BitMask(0) = 1
         BitMask(1) = 2
@@ -437,7 +425,7 @@ Partial Public Class Form1
         BitMask(5) = 32
         BitMask(6) = 64
         BitMask(7) = 128
-        If (ire0 And BitMask(ire1)) = BitMask(ire1) Then
+        If (value And BitMask(bit)) = BitMask(bit) Then
             BitTestRetuen = 1
         Else
             BitTestRetuen = 0
@@ -445,7 +433,7 @@ Partial Public Class Form1
     End Sub
 
     'BIT SET
-    Public Sub BitSet(ByVal ire0 As Integer, ByVal ire1 As Integer)
+    Public Sub BitSet(ByVal value As Integer, ByVal bit As Integer)
         Dim BitMask(7) As Integer
         BitMask(0) = 1
         BitMask(1) = 2
@@ -455,16 +443,16 @@ Partial Public Class Form1
         BitMask(5) = 32
         BitMask(6) = 64
         BitMask(7) = 128
-        BitTest(ire0, ire1)
+        BitTest(value, bit)
         If BitTestRetuen = 0 Then
-            BitResult = ire0 + BitMask(ire1)
+            BitResult = value + BitMask(bit)
         Else
-            BitResult = ire0
+            BitResult = value
         End If
     End Sub
 
     'BIT CLEAR
-    Public Sub BitClear(ByVal ire0 As Integer, ByVal ire1 As Integer)
+    Public Sub BitClear(ByVal value As Integer, ByVal bit As Integer)
         Dim BitMask(7) As Integer
         BitMask(0) = 1
         BitMask(1) = 2
@@ -474,24 +462,24 @@ Partial Public Class Form1
         BitMask(5) = 32
         BitMask(6) = 64
         BitMask(7) = 128
-        BitTest(ire0, ire1)
+        BitTest(value, bit)
         If BitTestRetuen = 1 Then
-            BitResult = ire0 - BitMask(ire1)
+            BitResult = value - BitMask(bit)
         Else
-            BitResult = ire0
+            BitResult = value
         End If
     End Sub
 
     'CHANGE CHECK
     Public Sub SysExChange()
         ChangeCheck = 0
-        For ck0 = 0 To 511
-            For ck1 = 0 To 127
-                If SysExBuffer(ck0, ck1) <> SysExBufferOld(ck0, ck1) Then
+        For row = 0 To 511
+            For column = 0 To 127
+                If SysExBuffer(row, column) <> SysExBufferOld(row, column) Then
                     ChangeCheck = 1
                 End If
-            Next ck1
-        Next ck0
+            Next column
+        Next row
     End Sub
 
     Private Sub Timer9_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer9.Tick

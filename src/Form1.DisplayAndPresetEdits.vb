@@ -56,19 +56,19 @@ Partial Public Class Form1
         For i = 0 To 7
             cPc_Addr = (i * 8) + 39
             BitTest(SysExBuffer(List_Preset.SelectedIndex, cPc_Addr), 0)
-            If BitTestRetuen = 1 Then
+            If BitTestReturn = 1 Then
                 PresetPc(i, 1) = 128
             Else
                 If PresetPc(i, 1) >= 128 Then PresetPc(i, 1) = PresetPc(i, 1) - 128 Else PresetPc(i, 1) = PresetPc(i, 1)
             End If
             BitTest(SysExBuffer(List_Preset.SelectedIndex, cPc_Addr), 1)
-            If BitTestRetuen = 1 Then
+            If BitTestReturn = 1 Then
                 PresetPc(i, 2) = 128
             Else
                 If PresetPc(i, 2) >= 128 Then PresetPc(i, 2) = PresetPc(i, 2) - 128 Else PresetPc(i, 2) = PresetPc(i, 2)
             End If
             BitTest(SysExBuffer(List_Preset.SelectedIndex, cPc_Addr), 2)
-            If BitTestRetuen = 1 Then
+            If BitTestReturn = 1 Then
                 PresetPc(i, 3) = 128
             Else
                 If PresetPc(i, 3) >= 128 Then PresetPc(i, 3) = PresetPc(i, 3) - 128 Else PresetPc(i, 3) = PresetPc(i, 3)
@@ -103,7 +103,7 @@ Partial Public Class Form1
         For i = 0 To 7
             cCc_Addr = (i * 8) + 39
             BitTest(SysExBuffer(List_Preset.SelectedIndex, cCc_Addr), 3)
-            If BitTestRetuen = 1 Then
+            If BitTestReturn = 1 Then
                 PresetCc(i, 1) = 128
             Else
                 If PresetCc(i, 1) >= 128 Then PresetCc(i, 1) = PresetCc(i, 1) - 128 Else PresetCc(i, 1) = PresetCc(i, 1)
@@ -161,17 +161,17 @@ Partial Public Class Form1
         ' its high bit, and then the bit stays in the channel value.
         For i = 0 To 10
             BitTest(GlobalCc(i, 0), 4)
-            If BitTestRetuen = 1 And GlobalCc(i, 1) < 128 Then
+            If BitTestReturn = 1 And GlobalCc(i, 1) < 128 Then
                 GlobalCc(i, 0) = GlobalCc(i, 0) - 16
                 GlobalCc(i, 1) = GlobalCc(i, 1) + 128
             End If
             BitTest(GlobalCc(i, 0), 5)
-            If BitTestRetuen = 1 And GlobalCc(i, 2) < 128 Then
+            If BitTestReturn = 1 And GlobalCc(i, 2) < 128 Then
                 GlobalCc(i, 0) = GlobalCc(i, 0) - 32
                 GlobalCc(i, 2) = GlobalCc(i, 2) + 128
             End If
             BitTest(GlobalCc(i, 0), 6)
-            If BitTestRetuen = 1 And GlobalCc(i, 3) < 128 Then
+            If BitTestReturn = 1 And GlobalCc(i, 3) < 128 Then
                 GlobalCc(i, 0) = GlobalCc(i, 0) - 64
                 GlobalCc(i, 3) = GlobalCc(i, 3) + 128
             End If

@@ -11,18 +11,16 @@ Partial Public Class Form1
         ' Template for bytes 0-31 of rows 0-360; every value is below &H80, as SysEx data bytes
         ' must be.
         Dim IxySysExParmChange() As Integer = {&H0, &H0, &H0, &H0, &H0, &H1, &H0, &H78, &H0, &H1, &H2, &H3, &H4, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0}
-        Dim IxySysExParmBlank() As Integer = {&H0, &H0, &H0, &H0, &H0, &H1, &H0, &H1F}
-        Dim IxyStrSite1() As Integer = {&H20, &H20, &H42, &H4B, &H20, &H20, &H20, &H50, &H52, &H53, &H54, &H20}
-        Dim IxyStrSite2() As Integer = {&H20, &H47, &H4C, &H4F, &H42, &H41, &H4C, &H20, &H50, &H52, &H53, &H54}
-        Dim IxyStrSite3() As Integer = {&H20, &H20, &H20, &H20, &H20, &H20, &H53, &H4F, &H4E, &H47, &H20, &H20}
-        Dim IxyStrBomo() As Integer = {&H0, &H0, &H0, &H78, &H0, &H0, &H0, &H0}
-        Dim IxyStrBomos() As Integer = {&H0, &H1, &H59, &H0, &H1, &H1, &H0, &H0, &H1, &H0, &H0, &H0, &H0, &H0, &H0, &H0}
+        Dim IxyPresetTitle() As Integer = {&H20, &H20, &H42, &H4B, &H20, &H20, &H20, &H50, &H52, &H53, &H54, &H20}
+        Dim IxyGlobalPresetTitle() As Integer = {&H20, &H47, &H4C, &H4F, &H42, &H41, &H4C, &H20, &H50, &H52, &H53, &H54}
+        Dim IxySongTitle() As Integer = {&H20, &H20, &H20, &H20, &H20, &H20, &H53, &H4F, &H4E, &H47, &H20, &H20}
+        Dim IxySongSlot() As Integer = {&H0, &H0, &H0, &H78, &H0, &H0, &H0, &H0}
+        Dim IxyUtilityRow() As Integer = {&H0, &H1, &H59, &H0, &H1, &H1, &H0, &H0, &H1, &H0, &H0, &H0, &H0, &H0, &H0, &H0}
         Dim StrPC As Integer() = {&H50, &H43, &H20, &H2E, &H4E, &H41, &H4D, &H45}       '"PC .NAME
         Dim StrCC As Integer() = {&H43, &H43, &H20, &H2E, &H4E, &H41, &H4D, &H45}       '"CC .NAME
         Dim StrNone As Integer() = {&H20, &H20, &H20, &H2E, &H4E, &H41, &H4D, &H45}     '"   .NAME
 
         Dim IntI, IntX, IntY, IntZ As Integer
-        Dim BCheck As Boolean
 
         ' The image is 512 rows of 128 bytes; rows 0-360 share one layout, rows 361-459 and
         ' 460-499 each have another, and rows 500-511 are set one by one.
@@ -33,8 +31,7 @@ Partial Public Class Form1
 
             ' Rows 0-127 carry their own row number in byte 33 and &HE in byte 39; rows 128-360
             ' leave byte 33 at zero and use &HF.
-            BCheck = IntI <= 127
-            If BCheck Then
+            If IntI <= 127 Then
                 For IntX = 32 To 38
                     SysExBuffer(IntI, IntX) = 0
                 Next IntX
@@ -57,11 +54,9 @@ Partial Public Class Form1
                 SysExBuffer(IntI, IntX) = 0
             Next IntX
 
-            IntY = 1
             For IntX = 1 To 7
                 ' Bytes 40, 48 ... 88 get the values 1 to 7.
                 SysExBuffer(IntI, IntX * 8 + 32) = IntX
-                IntY = IntY + 1
             Next IntX
 
             ' The last byte of each of those seven 8-byte slots (47, 55 ... 95) is &HF.
@@ -69,12 +64,11 @@ Partial Public Class Form1
                 SysExBuffer(IntI, IntX) = &HF
             Next IntX
 
-            ' Rows 0-359 get a numbered name in bytes 112-123; row 360 gets the fixed IxyStrSite2
-            ' text.
-            BCheck = IntI < 360
-            If BCheck Then
+            ' Rows 0-359 get a numbered name in bytes 112-123; row 360 gets the fixed
+            ' IxyGlobalPresetTitle text.
+            If IntI < 360 Then
                 For IntX = 112 To 123
-                    SysExBuffer(IntI, IntX) = IxyStrSite1(IntX - 112)
+                    SysExBuffer(IntI, IntX) = IxyPresetTitle(IntX - 112)
                 Next IntX
 
                 ' Adding &H30 turns a digit into its ASCII character. Example: row 37 gives IntY
@@ -86,7 +80,7 @@ Partial Public Class Form1
                 SysExBuffer(IntI, 123) = (IntI Mod 4) + &H31
             Else
                 For IntX = 112 To 123
-                    SysExBuffer(IntI, IntX) = IxyStrSite2(IntX - 112)
+                    SysExBuffer(IntI, IntX) = IxyGlobalPresetTitle(IntX - 112)
                 Next IntX
             End If
         Next IntI
@@ -97,12 +91,12 @@ Partial Public Class Form1
 
             For IntX = 0 To 5
                 For IntY = 0 To 7
-                    SysExBuffer(IntI, IntX * 8 + IntY) = IxyStrBomo(IntY)
+                    SysExBuffer(IntI, IntX * 8 + IntY) = IxySongSlot(IntY)
                 Next IntY
             Next IntX
 
             For IntX = 48 To 59
-                SysExBuffer(IntI, IntX) = IxyStrSite3(IntX - 48)
+                SysExBuffer(IntI, IntX) = IxySongTitle(IntX - 48)
             Next IntX
 
             ' These overwrite the last two bytes of the name copied just above, so that copy must
@@ -212,9 +206,9 @@ Partial Public Class Form1
         For IntX = 120 To 127
             SysExBuffer(510, IntX) = 0
         Next IntX
-        ' Row 511 takes the 16-byte IxyStrBomos block, then zeros for the rest.
+        ' Row 511 takes the 16-byte IxyUtilityRow block, then zeros for the rest.
         For IntX = 0 To 15
-            SysExBuffer(511, IntX) = IxyStrBomos(IntX)
+            SysExBuffer(511, IntX) = IxyUtilityRow(IntX)
         Next IntX
 
         For IntX = 16 To 127
@@ -312,7 +306,7 @@ Partial Public Class Form1
         e.Handled = True
     End Sub
 
-    Private Sub CcF1Von_CmbBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CcF1VOn_CmbBox.KeyPress, CcF2VOn_CmbBox.KeyPress, CcC3VOn_CmbBox.KeyPress, CcC2VOn_CmbBox.KeyPress, CcC1VOn_CmbBox.KeyPress
+    Private Sub CcF1VOn_CmbBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CcF1VOn_CmbBox.KeyPress, CcF2VOn_CmbBox.KeyPress, CcC3VOn_CmbBox.KeyPress, CcC2VOn_CmbBox.KeyPress, CcC1VOn_CmbBox.KeyPress
         e.Handled = True
     End Sub
 
@@ -340,7 +334,7 @@ Partial Public Class Form1
     ' ********************************************************************************************************
 
     ' ********************************************************************************************************
-    Private Sub UtilGroupSelect_CmbBox_CmbBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles UtilGroupSelect_CmbBox.KeyPress
+    Private Sub UtilGroupSelect_CmbBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles UtilGroupSelect_CmbBox.KeyPress
         e.Handled = True
     End Sub
 #End Region

@@ -426,9 +426,9 @@ Partial Public Class Form1
         BitMask(6) = 64
         BitMask(7) = 128
         If (value And BitMask(bit)) = BitMask(bit) Then
-            BitTestRetuen = 1
+            BitTestReturn = 1
         Else
-            BitTestRetuen = 0
+            BitTestReturn = 0
         End If
     End Sub
 
@@ -444,7 +444,7 @@ Partial Public Class Form1
         BitMask(6) = 64
         BitMask(7) = 128
         BitTest(value, bit)
-        If BitTestRetuen = 0 Then
+        If BitTestReturn = 0 Then
             BitResult = value + BitMask(bit)
         Else
             BitResult = value
@@ -463,7 +463,7 @@ Partial Public Class Form1
         BitMask(6) = 64
         BitMask(7) = 128
         BitTest(value, bit)
-        If BitTestRetuen = 1 Then
+        If BitTestReturn = 1 Then
             BitResult = value - BitMask(bit)
         Else
             BitResult = value

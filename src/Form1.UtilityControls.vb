@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "INIT Delcarations"
+#Region "INIT Declarations"
     ''' <summary>
     ''' WithEvents lets other parts of this partial class attach handlers to these controls with
     ''' Handles clauses. Assigning a new control to a field moves those handlers to it.

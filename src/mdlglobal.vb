@@ -11,7 +11,7 @@ Module mdlglobal
     ' 0: the image came from New or a file; 1: it came from the device.
     Public SysExType As Integer
     Public ChangeCheck As Integer
-    Public BitTestRetuen As Integer
+    Public BitTestReturn As Integer
     Public BitResult As Integer
     ' The shown preset: PC slots (channel, number, MSB, LSB), CC slots (channel, number, value),
     ' tempo (select, BPM).

@@ -214,29 +214,29 @@ Partial Public Class Form1
 
     'NEW CLICKED
     Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
-        Dim usrno As Integer
-        Dim usrmode As Integer
+        Dim answer As Integer
+        Dim choice As Integer
 
         SysExChange()
 
         If (ChangeCheck = 0) And (SysExType = 0) Then
-            usrmode = 0
+            choice = 0
         Else
-            usrno = MsgBox("                       Do you want to save?", MsgBoxStyle.YesNoCancel, "WARNING")
-            Select Case usrno
+            answer = MsgBox("                       Do you want to save?", MsgBoxStyle.YesNoCancel, "WARNING")
+            Select Case answer
                 Case vbYes
-                    usrmode = 1
+                    choice = 1
                 Case vbNo
-                    usrmode = 2
+                    choice = 2
                 Case vbCancel
-                    usrmode = 3
+                    choice = 3
             End Select
         End If
-        If (usrmode = 0) Or (usrmode = 2) Then
+        If (choice = 0) Or (choice = 2) Then
             '特に何もしないNOが押された時また何もしないユーザーがのばあい
             NewTool()
         Else
-            If (usrmode = 1) Then
+            If (choice = 1) Then
                 SaveAsTool()
                 NewTool()
             Else
@@ -303,29 +303,29 @@ Partial Public Class Form1
 
     'EXIT CLICKED
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
-        Dim usrno As Integer
-        Dim usrmode As Integer
+        Dim answer As Integer
+        Dim choice As Integer
 
         SysExChange()
 
         If (ChangeCheck = 0) And (SysExType = 0) Then
-            usrmode = 0
+            choice = 0
         Else
-            usrno = MsgBox("                       Do you want to save?", MsgBoxStyle.YesNoCancel, "WARNING")
-            Select Case usrno
+            answer = MsgBox("                       Do you want to save?", MsgBoxStyle.YesNoCancel, "WARNING")
+            Select Case answer
                 Case vbYes
-                    usrmode = 1
+                    choice = 1
                 Case vbNo
-                    usrmode = 2
+                    choice = 2
                 Case vbCancel
-                    usrmode = 3
+                    choice = 3
             End Select
         End If
-        If (usrmode = 0) Or (usrmode = 2) Then
+        If (choice = 0) Or (choice = 2) Then
             '特に何もしないNOが押された時また何もしないユーザーがのばあい
             ExitTool()
         Else
-            If (usrmode = 1) Then
+            If (choice = 1) Then
                 SaveAsTool()
                 ExitTool()
             Else

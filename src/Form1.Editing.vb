@@ -333,33 +333,12 @@ Partial Public Class Form1
         ' 2011.04.25
         ' 機能：プリセットタイトル変更
         '+++++++++++++++++++++++++++++++++++++++++++
-        Dim title As String
-        Dim character As String
-        Dim i As Integer
-        Dim code As Integer
-
-        '変数初期化
-        title = ""
-        character = ""
-
         'プリセットタイトル取得
-        For i = 0 To 11
-            ' Preset titles are 12 bytes at offsets 112 to 123 of the preset row.
-            code = SysExBuffer(preset, 112 + i)
-            If (code > &H1F) And (code < &H7E) Then
-                character = Chr(code)
-
-            Else
-                character = " "
-
-            End If
-
-            title = title & character
-        Next i
+        ' Preset titles are 12 bytes at offsets 112 to 123 of the preset row.
 
         ' This appends to the box rather than replacing it, so callers clear the box first.
         ' Trailing padding spaces are dropped.
-        TxtPresetTitle.Text &= RTrim(title)
+        TxtPresetTitle.Text &= RTrim(RowText(preset, 112, 12))
 
         TitleNumber.Text = CStr(Len(TxtPresetTitle.Text)) & " / 12 "
 
@@ -483,30 +462,10 @@ Partial Public Class Form1
         ' 2011.04.25
         ' 機能：ソングタイトル変更
         '+++++++++++++++++++++++++++++++++++++++++++
-        Dim title As String
-        Dim character As String
-        Dim i As Integer
-        Dim code As Integer
-
-        '変数初期化
-        title = ""
-        character = ""
-
         'ソングタイトル取得
-        For i = 0 To 11
-            ' Song rows start at 361 and set rows at 460, so song indexes must stay below 99 to
-            ' avoid the set rows. Song and set titles both sit at offsets 48 to 59.
-            code = SysExBuffer(song + 361, 48 + i)
-            If (code > &H1F) And (code < &H7E) Then
-                character = Chr(code)
-            Else
-                character = " "
-            End If
-
-            title = title & character
-        Next i
-
-        TxtSongTitle.Text &= RTrim(title)
+        ' Song rows start at 361 and set rows at 460, so song indexes must stay below 99 to
+        ' avoid the set rows. Song and set titles both sit at offsets 48 to 59.
+        TxtSongTitle.Text &= RTrim(RowText(song + 361, 48, 12))
 
         SongTitleNumber.Text = CStr(Len(TxtSongTitle.Text)) & " / 12 "
 
@@ -782,28 +741,8 @@ Partial Public Class Form1
         ' 2011.04.25
         ' 機能：セットタイトル変更
         '+++++++++++++++++++++++++++++++++++++++++++
-        Dim title As String
-        Dim character As String
-        Dim i As Integer
-        Dim code As Integer
-
-        '変数初期化
-        title = ""
-        character = ""
-
         'セットタイトル取得
-        For i = 0 To 11
-            code = SysExBuffer(setIndex + 460, 48 + i)
-            If (code > &H1F) And (code < &H7E) Then
-                character = Chr(code)
-            Else
-                character = " "
-            End If
-
-            title = title & character
-        Next i
-
-        TxtSetTitle.Text &= RTrim(title)
+        TxtSetTitle.Text &= RTrim(RowText(setIndex + 460, 48, 12))
 
         SetTitleNumber.Text = CStr(Len(TxtSetTitle.Text)) & " / 12 "
 

@@ -9,9 +9,6 @@ Partial Public Class Form1
         Dim SelectedSong As Integer = List_Song.SelectedIndex
         Dim SelectedPresetInSong As Integer = List_PresetInSong.SelectedIndex
         Dim SelectedAvPreset As Integer = List_AvPreset.SelectedIndex
-        Dim code As Integer = 0
-        Dim character As String = ""
-        Dim title As String = ""
         ' With no song, slot or preset selected there is nothing to fill.
         If SelectedSong < 0 Or SelectedPresetInSong < 0 Or SelectedAvPreset < 0 Then Exit Sub
         ' Splits the flat preset index into two 7-bit parts for the memory image. For example,
@@ -27,17 +24,8 @@ Partial Public Class Form1
         ' Bnk and Prst.
         PresetInSong(SelectedPresetInSong) = SelectedAvPreset
 
-        For position = 0 To 11
-            ' A preset's name is the 12 bytes at offsets 112 to 123 of its row. Any byte outside
-            ' 32 to 125 is shown as a space.
-            code = SysExBuffer(SelectedAvPreset, 112 + position)
-            If code > 31 And code < 126 Then
-                character = Chr(code)
-            Else
-                character = " "
-            End If
-            title = title & character
-        Next position
+        ' A preset's name is the 12 bytes at offsets 112 to 123 of its row.
+        Dim title As String = RowText(SelectedAvPreset, 112, 12)
         List_PresetInSong.Items.Item(SelectedPresetInSong) = " PRST" & SelectedPresetInSong + 1 & " : " & title
     End Sub
 
@@ -173,9 +161,6 @@ Partial Public Class Form1
         Dim SelectedSet As Integer = List_Set.SelectedIndex
         Dim SelectedSongInSet As Integer = List_SongInSet.SelectedIndex
         Dim SelectedAvSong As Integer = List_AvSong.SelectedIndex
-        Dim code As Integer = 0
-        Dim character As String = ""
-        Dim title As String = ""
         ' With no set, slot or song selected there is nothing to fill.
         If SelectedSet < 0 Or SelectedSongInSet < 0 Or SelectedAvSong < 0 Then Exit Sub
 
@@ -183,18 +168,8 @@ Partial Public Class Form1
         SysExBuffer(SelectedSet + 460, SelectedSongInSet) = SelectedAvSong
         SongInSet(SelectedSongInSet) = SelectedAvSong
 
-        Dim position = 0
-        For position = 0 To 11
-            ' A song's name is the 12 bytes at offsets 48 to 59 of its row (361 plus the song
-            ' index).
-            code = SysExBuffer(SelectedAvSong + 361, 48 + position)
-            If code > 31 And code < 126 Then
-                character = Chr(code)
-            Else
-                character = " "
-            End If
-            title = title & character
-        Next position
+        ' A song's name is the 12 bytes at offsets 48 to 59 of its row (361 plus the song index).
+        Dim title As String = RowText(SelectedAvSong + 361, 48, 12)
 
         ' Slot numbers are padded to two digits to match the labels built in ComboBox_Ini, for
         ' example " SONG 07".
